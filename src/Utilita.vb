@@ -1,0 +1,31 @@
+Module Utilità
+
+    Public Sub Raise(ByVal [event] As [Delegate], ByVal data As Object())
+
+        If [event] Is Nothing Then Return
+        For Each d As [Delegate] In [event].GetInvocationList()
+            Dim se As ComponentModel.ISynchronizeInvoke = CType(d.Target, ComponentModel.ISynchronizeInvoke)
+            If se IsNot Nothing AndAlso se.InvokeRequired Then
+                ' Asynchronous: subscribers on another UI thread run after Raise returns, not
+                ' before.
+                se.BeginInvoke(d, data)
+            Else
+                d.DynamicInvoke(data)
+            End If
+        Next
+    End Sub
+
+
+    Public Sub set_numeric_safevalue(ByVal numupdown As NumericUpDown, ByVal val As Integer)
+        ' Setting Value outside Minimum..Maximum throws, so clamp; range 0-100 turns 150 into 100
+        ' and -5 into 0.
+        If val >= numupdown.Minimum AndAlso val <= numupdown.Maximum Then
+            numupdown.Value = val
+        ElseIf val > numupdown.Maximum Then
+            numupdown.Value = numupdown.Maximum
+        Else
+            numupdown.Value = numupdown.Minimum
+        End If
+    End Sub
+
+End Module
