@@ -7,8 +7,8 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Public Delegate Sub BootAttachedEventHandler(sender As Object, e As System.EventArgs)
-    Private Delegate Sub UsbAttachedEventHandler(sender As Object, e As System.EventArgs)
-    Private Delegate Sub UsbDetachedEventHandler(sender As Object, e As System.EventArgs)
+    Public Delegate Sub UsbAttachedEventHandler(sender As Object, e As System.EventArgs)
+    Public Delegate Sub UsbDetachedEventHandler(sender As Object, e As System.EventArgs)
 
     ''' <summary>
     ''' Each entry starts a 64-byte block, matching the 64 bytes one EepromReadJob returns. For

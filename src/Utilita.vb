@@ -1,6 +1,6 @@
 Module Utilità
 
-    Public Sub Raise(ByVal [event] As [Delegate], ByVal data As Object())
+    Public Sub Raise(ByVal [event] As [Delegate], ByVal ParamArray data As Object())
 
         If [event] Is Nothing Then Return
         For Each d As [Delegate] In [event].GetInvocationList()
@@ -15,6 +15,17 @@ Module Utilità
         Next
     End Sub
 
+
+    ''' <summary>
+    ''' Runs action on the control's UI thread and waits for it, so the caller can read what it set.
+    ''' </summary>
+    Public Sub InvokeControl(Of T As Control)(ByVal control As T, ByVal action As Action(Of T))
+        If control.InvokeRequired Then
+            control.Invoke(action, control)
+        Else
+            action(control)
+        End If
+    End Sub
 
     Public Sub set_numeric_safevalue(ByVal numupdown As NumericUpDown, ByVal val As Integer)
         ' Setting Value outside Minimum..Maximum throws, so clamp; range 0-100 turns 150 into 100
