@@ -12,7 +12,7 @@ Partial Public Class Form1
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub Sinottico1_An2Calibrated(sender As Object, e As sinottico.CalibrationEventArgs)
+    Private Sub Sinottico1_An2Calibrated(sender As Object, e As sinottico.CalibrationEventArgs) Handles Sinottico1.An2Calibrated
         ' The panel is disabled and status polling stopped so that no status request can run while
         ' the calibration command goes out. Both are restored at the end on every path, including
         ' when the unit is absent or disconnected.
@@ -41,12 +41,38 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' Input Analogico 1 calibrazione avvenuta
+    ''' </summary>
+    Private Sub Sinottico1_An1Calibrated(sender As Object, e As sinottico.CalibrationEventArgs) Handles Sinottico1.An1Calibrated
+        ' As for AN2: no status request runs while the command goes out.
+        Sinottico1.Enabled = False
+        TimerStatus.Stop()
+
+        If TALLENIA IsNot Nothing AndAlso TALLENIA.IsConnected Then
+            ' Command &H14 calibrates AN1 for PT100, &H17 for PT1000.
+            If (e.calib_mode = sinottico.CalibrationEventArgs.Cmode.PT100) Then
+                If USBWriteData(&H14, &H1) IsNot Nothing Then
+                    MsgBox("AN1 PT100 Calibration: OK!")
+                End If
+            Else
+                If USBWriteData(&H17, &H1) IsNot Nothing Then
+                    MsgBox("AN1 PT1000 Calibration: OK!")
+                End If
+            End If
+        End If
+
+        TimerStatus.Start()
+        Sinottico1.Enabled = True
+
+    End Sub
+
+    ''' <summary>
     ''' Relais Changed
     ''' </summary>
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub Sinottico1_RelaysChanged(sender As Object, e As sinottico.RelayEventArgs)
+    Private Sub Sinottico1_RelaysChanged(sender As Object, e As sinottico.RelayEventArgs) Handles Sinottico1.RelaysChanged
 
         ' This only records the new relay state. No USB traffic happens in this handler.
         rchanged = True
@@ -246,16 +272,14 @@ Partial Public Class Form1
         Return Task.Factory.StartNew(Function()
 
                                          If TALLENIA IsNot Nothing Then
-                                             ' cmd(64) declares 65 bytes (indexes 0..64). Byte 0
-                                             ' is the command, byte 1 the page, and data starts at
-                                             ' byte 2. data longer than 63 bytes makes Array.Copy
-                                             ' throw inside the task.
-                                             Dim cmd(64) As Byte
+                                             ' cmd(66) declares 67 bytes (indexes 0..66). Byte 0
+                                             ' is the command, bytes 1 and 2 the address (high,
+                                             ' low), and the 64-byte page starts at byte 3.
+                                             Dim cmd(66) As Byte
                                              cmd(0) = &H80 ' 128 Write Eeprom request
-                                             ' Narrowing to Byte throws OverflowException for an
-                                             ' address outside 0..255.
-                                             cmd(1) = address
-                                             Array.Copy(data, 0, cmd, 2, data.Length)
+                                             cmd(1) = ByteConversion.HighByte(address)
+                                             cmd(2) = ByteConversion.LowByte(address)
+                                             Array.Copy(data, 0, cmd, 3, data.Length)
 
                                              If TALLENIA.IsConnected Then
 
@@ -290,7 +314,8 @@ Partial Public Class Form1
                                              ' is no device, it is disconnected, or the read
                                              ' fails.
                                              cmd(0) = &H90  ' 0x90 (144) EEPROM_READ
-                                             cmd(1) = address
+                                             cmd(1) = ByteConversion.HighByte(address)
+                                             cmd(2) = ByteConversion.LowByte(address)
 
                                              If TALLENIA.IsConnected Then
 
@@ -298,7 +323,9 @@ Partial Public Class Form1
                                                  Dim report As HidDeviceData = TALLENIA.Read()
 
                                                  If report.Status = HidDeviceData.ReadStatus.Success Then
-                                                     Return report.Data
+                                                     ' Byte 0 of the report is left out, as in
+                                                     ' EepromReadJob: the page is the 64 bytes after it.
+                                                     Return ByteConversion.SubBytes(report.Data, 1, 64)
 
                                                  End If
 
@@ -331,11 +358,13 @@ Partial Public Class Form1
                                              If TALLENIA.IsConnected Then
 
                                                  TALLENIA.Write(cmd)
+                                                 Dim report As HidDeviceData = TALLENIA.Read()
 
-                                                 ' The returned array is the request buffer itself,
-                                                 ' not a reply. Nothing means the command was not
-                                                 ' sent.
-                                                 Return cmd
+                                                 ' The reply report is returned, its data from
+                                                 ' byte 1. Nothing means no reply was read.
+                                                 If report.Status = HidDeviceData.ReadStatus.Success Then
+                                                     Return report.Data
+                                                 End If
 
                                              End If
 
@@ -351,7 +380,7 @@ Partial Public Class Form1
     ''' Invia il commando USB per richiedere il valore dell'indirizzo richiesto in Ram.
     ''' </summary>
     ''' <param name="address">0x00 - 0xFF indirizzo di memoria</param>
-    ''' <returns>l'indirizzo inviato in caso di successo</returns>
+    ''' <returns>il report letto in caso di successo</returns>
     ''' <remarks></remarks>
     Private Function USBReadData(ByVal address As Byte) As Task(Of Byte())
 
@@ -371,9 +400,7 @@ Partial Public Class Form1
                                                  Dim report As HidDeviceData = TALLENIA.Read()
 
                                                  If report.Status = HidDeviceData.ReadStatus.Success Then
-                                                     ' The returned array is the request; the report that
-                                                     ' was read back is only used to check its status.
-                                                     Return cmd
+                                                     Return report.Data
                                                  End If
 
                                              End If
@@ -560,8 +587,8 @@ Partial Public Class Form1
                     ' first time only: write date to "data di acquisto"
 
                     Dim bytes As Byte() = System.Text.Encoding.ASCII.GetBytes(Now.ToString("dd/MM/yy"))
-                    ' Page 0 is copied from Eeprom, not from ReadedEeprom.
-                    Dim tmpPage As Byte() = Eeprom.Pages(0).ToBytes
+                    ' Page 0 is copied from what was read, so the IMEI is kept.
+                    Dim tmpPage As Byte() = ReadedEeprom.Pages(0).ToBytes.Clone
 
                     ' "dd/MM/yy" is 8 ASCII bytes, so only bytes 16..23 are overwritten. Bytes
                     ' 24..25 keep their copied content.
@@ -716,7 +743,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub TimerUSB_Tick(sender As Object, e As EventArgs)
+    Private Sub TimerUSB_Tick(sender As Object, e As EventArgs) Handles TimerUSB.Tick
 
         ' The first tick uses whatever interval was configured; every later tick runs one second
         ' apart.
@@ -764,7 +791,7 @@ Partial Public Class Form1
     ''' TALLENIA inserted by user
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub TALLENIA_Inserted()
+    Private Sub TALLENIA_Inserted() Handles TALLENIA.Inserted
 
         ' The mode must be set before raising, because Form1_UsbAttached branches on TALLENIA_mode.
         TALLENIA_mode = usbmode.USBMODE
@@ -781,7 +808,7 @@ Partial Public Class Form1
     ''' TALLENIA removed by user
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub TALLENIA_Removed()
+    Private Sub TALLENIA_Removed() Handles TALLENIA.Removed
 
         Raise(UsbDetachedEvent, Me, New EventArgs())
 
@@ -843,7 +870,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub TALLENIA_BASE_Inserted()
+    Private Sub TALLENIA_BASE_Inserted() Handles TALLENIA_BASE.Inserted
 
         ' SD mode is set before raising so Form1_UsbAttached takes the SD branch.
         TALLENIA_mode = usbmode.SDMODE
@@ -855,7 +882,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub TALLENIA_BASE_Removed()
+    Private Sub TALLENIA_BASE_Removed() Handles TALLENIA_BASE.Removed
 
         Raise(UsbDetachedEvent, Me, New EventArgs())
 

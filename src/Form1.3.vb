@@ -23,7 +23,7 @@ Partial Public Class Form1
 
     '*************************************************************************************************************
     '*************************************************************************************************************
-    Private Sub PrintDocument1_BeginPrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub PrintDocument1_BeginPrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint
         ' Margins are in hundredths of an inch, so 30 is about 0.3 inch on the left, right and
         ' top, and the bottom gets 0.6 inch.
         PrintDocument1.DefaultPageSettings.Margins = New Drawing.Printing.Margins(30, 30, 30, 60)
@@ -36,7 +36,7 @@ Partial Public Class Form1
     End Sub
     '*************************************************************************************************************
     '*************************************************************************************************************
-    Private Sub PrintDocument1_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument1_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         ' Print returns the index of the first character that did not fit. That index is kept as
         ' the start for the next page.
         checkPrint = RichTextBoxPrintCtrl1.Print(CheckPrint, RichTextBoxPrintCtrl1.TextLength, e)
@@ -225,7 +225,7 @@ Partial Public Class Form1
         End Set
     End Property
 
-    Private Sub TALLENIA_BOOT_Inserted()
+    Private Sub TALLENIA_BOOT_Inserted() Handles TALLENIA_BOOT.Inserted
 
         Dim bootinfo() As Byte = {}
         ' The product string decides the boot mode. "P1" is tested before "P2", so a string
@@ -246,7 +246,7 @@ Partial Public Class Form1
         End If
 
     End Sub
-    Private Sub TALLENIA_BOOT_Removed()
+    Private Sub TALLENIA_BOOT_Removed() Handles TALLENIA_BOOT.Removed
 
         ' Detaching returns the mode to none and clears the USB info shown.
         Boot = enbootmode.none
@@ -257,7 +257,7 @@ Partial Public Class Form1
         Button7UpdateFw.Enabled = True
     End Sub
 
-    Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
 
         ' Polls every 100 ms for the life of the worker.
         While True
@@ -428,5 +428,85 @@ Partial Public Class Form1
         Button5Msd.Enabled = False
         Await USBWriteData(19, 35)
         Button5Msd.Enabled = True
+    End Sub
+
+    Private Sub Form1_Load(sender As Object, e As System.EventArgs) Handles Me.Load
+        ' The command line may change the saved language before it is applied.
+        ControlloCommandLine()
+        SetLanguage(My.Settings.Localization)
+        ' Until a unit is attached only the file commands are enabled.
+        ButtonsEnabled(False)
+        progress_reset()
+        BackgroundWorker1.RunWorkerAsync()
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        AboutBox1.ShowDialog(Me)
+    End Sub
+
+    Private Sub AdvancedModeToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AdvancedModeToolStripMenuItem.Click
+        ' The next write includes page 0; Button4Write_Click clears the mode again.
+        adminmode = True
+    End Sub
+
+    Private Sub Button1Load_Click(sender As System.Object, e As System.EventArgs) Handles Button1Load.Click, LoadToolStripMenuItem.Click
+        Using dialog As New OpenFileDialog
+            dialog.Filter = "TALLENIA Binary File (*.bin)|*.bin|All files (*.*)|*.*"
+            If dialog.ShowDialog(Me) <> DialogResult.OK Then Return
+            ' A file of another length is refused by LoadBin, and the tabs keep their data.
+            Dim loaded As New EEPROM_24LC1025
+            If loaded.LoadBin(dialog.FileName) Then
+                ReadedEeprom = loaded
+                LoadSettings()
+                Inputs1.SetSMSUsers(SmsUsersPanel1.GetUsersList)
+            End If
+        End Using
+    End Sub
+
+    Private Sub Button2Save_Click(sender As System.Object, e As System.EventArgs) Handles Button2Save.Click, SaveToolStripMenuItem.Click
+        WriteSettings().SaveBin()
+    End Sub
+
+    Private Sub Button6Usb_Click(sender As System.Object, e As System.EventArgs) Handles Button6Usb.Click
+        ' In SD mode the micro-SD base is the attached device, so the command goes to it.
+        If TALLENIA_BASE IsNot Nothing AndAlso TALLENIA_BASE.IsConnected Then
+            Dim cmd(64) As Byte
+            cmd(0) = &H1C ' 28 back to USB mode
+            cmd(1) = 1
+            TALLENIA_BASE.Write(cmd)
+        End If
+    End Sub
+
+    Private Sub Button7UpdateFw_Click(sender As System.Object, e As System.EventArgs) Handles Button7UpdateFw.Click
+        fw_update_module.CheckFw(Me)
+    End Sub
+
+    Private Async Sub Button8Restart_Click(sender As System.Object, e As System.EventArgs) Handles Button8Restart.Click
+        Await USBWriteData(&H1A, 1) ' 26 restart
+    End Sub
+
+    Private Async Sub Button9Factory_Click(sender As System.Object, e As System.EventArgs) Handles Button9Factory.Click
+        Await USBWriteData(&H1B, 1) ' 27 factory settings
+    End Sub
+
+    Private Async Sub ButtonSystemClock_Click(sender As System.Object, e As System.EventArgs) Handles ButtonSystemClock.Click
+        ' Commands &H30 to &H35 set the unit's second, minute, hour, day, month and year (two digits).
+        Dim clock As Date = Now
+        Dim fields As Integer() = {clock.Second, clock.Minute, clock.Hour, clock.Day, clock.Month, clock.Year Mod 100}
+        For i As Integer = 0 To 5
+            Await USBWriteData(&H30 + i, fields(i))
+        Next
+    End Sub
+
+    Private Sub UsersGuideToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles UsersGuideToolStripMenuItem.Click
+        Process.Start(IO.Path.Combine(My.Application.Info.DirectoryPath, "UsersGuide.txt"))
+    End Sub
+
+    Private Sub QuickToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles QuickToolStripMenuItem.Click
+        Process.Start(IO.Path.Combine(My.Application.Info.DirectoryPath, "QuickReference.txt"))
+    End Sub
+
+    Private Sub SmsUsersPanel1_UsersChanged(sender As Object, ByRef e As System.EventArgs) Handles SmsUsersPanel1.UsersChanged
+        Inputs1.SetSMSUsers(SmsUsersPanel1.GetUsersList)
     End Sub
 End Class

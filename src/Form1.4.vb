@@ -287,7 +287,7 @@ Partial Public Class Form1
                     m = Await USBWriteData(25, rstatus)
                     If Not (m Is Nothing) Then
                         ' Byte 1 of the reply becomes the displayed output state.
-                        Sinottico1.outputs = m(1)
+                        Sinottico1.set_outputs(m(1))
                     End If
                 Else
                     Dim r = Await USBReadData(9)
