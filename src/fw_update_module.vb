@@ -38,8 +38,10 @@ Module fw_update_module
             If MsgBox("Do you want to update firmware?" & vbCrLf & _
                          "Remember: upgrade firmware at your own risk only!" & vbCrLf & _
                          "Version Found: " & ver & vbCrLf, MsgBoxStyle.YesNo, "Update firmware") = MsgBoxResult.Yes Then
-                ' Process.Start returns at once, without waiting for the loader to finish.
-                Dim bootProcess As Process = Process.Start(blpath, "-w " & fwpath)
+                ' Process.Start returns at once, without waiting for the loader to finish. The
+                ' paths are handed on with the system's separator: Mono reads a backslash in the
+                ' arguments as an escape.
+                Dim bootProcess As Process = Process.Start(blpath.Replace("\"c, IO.Path.DirectorySeparatorChar), "-w " & fwpath.Replace("\"c, IO.Path.DirectorySeparatorChar))
                 Return True
             End If
             Return False
