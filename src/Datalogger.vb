@@ -73,4 +73,11 @@ Public Class Datalogger
         Label6_ss.Text = man.GetString("dlstr6")
         CheckBox1_enabled.Text = man.GetString("dlstr7")
     End Sub
+    ''' <summary>
+    ''' Replaces the title and the sampling caption, for a page that edits another period with it.
+    ''' </summary>
+    Public Sub SetTitles(ByVal title As String, ByVal sampling As String)
+        Label1_title.Text = title
+        Label2_sampling.Text = sampling
+    End Sub
 End Class

@@ -88,6 +88,9 @@ Partial Class UserControl1
         Me.CheckBox12 = New System.Windows.Forms.CheckBox()
         Me.ToggleSwitch2 = New DevExpress.XtraEditors.ToggleSwitch()
         Me.TableLayoutPanel2 = New System.Windows.Forms.TableLayoutPanel()
+        Me.ComboBoxMode = New System.Windows.Forms.ComboBox()
+        Me.RadioButtonT1 = New System.Windows.Forms.RadioButton()
+        Me.RadioButtonT2 = New System.Windows.Forms.RadioButton()
         CType(Me.T1_max, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.T1_min, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox2.SuspendLayout()
@@ -589,6 +592,9 @@ Partial Class UserControl1
         '
         'GroupBox3
         '
+        Me.GroupBox3.Controls.Add(Me.RadioButtonT2)
+        Me.GroupBox3.Controls.Add(Me.RadioButtonT1)
+        Me.GroupBox3.Controls.Add(Me.ComboBoxMode)
         Me.GroupBox3.Controls.Add(Me.Label15)
         Me.GroupBox3.Controls.Add(Me.Label1)
         Me.GroupBox3.Controls.Add(Me.Label02_threshold1)
@@ -614,6 +620,43 @@ Partial Class UserControl1
         Me.Label15.Size = New System.Drawing.Size(95, 13)
         Me.Label15.TabIndex = 95
         Me.Label15.Text = "NB: hysteresis.... "
+        '
+        'ComboBoxMode
+        '
+        Me.ComboBoxMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBoxMode.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ComboBoxMode.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ComboBoxMode.Items.AddRange(New Object() {"Disabled", "Voltage (V)", "Current (mA)", "PT100 (°C)", "PT1000 (°C)"})
+        Me.ComboBoxMode.Location = New System.Drawing.Point(240, 47)
+        Me.ComboBoxMode.Name = "ComboBoxMode"
+        Me.ComboBoxMode.Size = New System.Drawing.Size(150, 21)
+        Me.ComboBoxMode.TabIndex = 96
+        '
+        'RadioButtonT1
+        '
+        Me.RadioButtonT1.AutoSize = True
+        Me.RadioButtonT1.Checked = True
+        Me.RadioButtonT1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RadioButtonT1.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.RadioButtonT1.Location = New System.Drawing.Point(420, 31)
+        Me.RadioButtonT1.Name = "RadioButtonT1"
+        Me.RadioButtonT1.Size = New System.Drawing.Size(83, 17)
+        Me.RadioButtonT1.TabIndex = 97
+        Me.RadioButtonT1.TabStop = True
+        Me.RadioButtonT1.Text = "Threshold 1"
+        Me.RadioButtonT1.UseVisualStyleBackColor = True
+        '
+        'RadioButtonT2
+        '
+        Me.RadioButtonT2.AutoSize = True
+        Me.RadioButtonT2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RadioButtonT2.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.RadioButtonT2.Location = New System.Drawing.Point(420, 54)
+        Me.RadioButtonT2.Name = "RadioButtonT2"
+        Me.RadioButtonT2.Size = New System.Drawing.Size(83, 17)
+        Me.RadioButtonT2.TabIndex = 98
+        Me.RadioButtonT2.Text = "Threshold 2"
+        Me.RadioButtonT2.UseVisualStyleBackColor = True
         '
         'Label9
         '
@@ -1033,5 +1076,8 @@ Partial Class UserControl1
     Private WithEvents Label14 As System.Windows.Forms.Label
     Friend WithEvents ToggleSwitch1 As DevExpress.XtraEditors.ToggleSwitch
     Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ComboBoxMode As System.Windows.Forms.ComboBox
+    Friend WithEvents RadioButtonT1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonT2 As System.Windows.Forms.RadioButton
 
 End Class
