@@ -16,6 +16,9 @@ Friend Class Harness
     ''' <summary>The texts of the message boxes shown, each answered with Answer.</summary>
     Public ReadOnly Messages As New List(Of String)
     Public Answer As DialogResult = DialogResult.OK
+    ''' <summary>The type names of the other dialogs shown.</summary>
+    Public ReadOnly Shown As New List(Of String)
+    Private ReadOnly opened As New Dictionary(Of Form, Date)
     Private WithEvents Closer As New System.Windows.Forms.Timer With {.Interval = 50}
 
     Public Const Unit As String = "04D8_F698"
@@ -107,12 +110,20 @@ Friend Class Harness
         Return File.ReadAllBytes(DeviceFile(Unit, "eeprom.bin")).Skip(page * 64).Take(64).ToArray
     End Function
 
+    ''' <summary>Answers each message box, and closes any other dialog half a second after it opened.</summary>
     Private Sub Closer_Tick(sender As Object, e As EventArgs) Handles Closer.Tick
         For Each open As Form In Application.OpenForms.Cast(Of Form).ToList
             If open.GetType.Name.Contains("MessageBox") Then
                 Dim text As FieldInfo = open.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
                 Messages.Add(If(text IsNot Nothing, CStr(text.GetValue(open)), open.Text))
                 open.DialogResult = Answer
+            ElseIf open IsNot Form AndAlso open.Visible Then
+                If Not opened.ContainsKey(open) Then
+                    opened(open) = Now
+                    Shown.Add(open.GetType.Name)
+                ElseIf Now > opened(open).AddMilliseconds(500) Then
+                    open.Close()
+                End If
             End If
         Next
     End Sub
