@@ -429,11 +429,17 @@ Namespace DevExpress.XtraTab
     ''' </summary>
     Public Class XtraTabControl
         Inherits TabControl
+        Implements System.ComponentModel.ISupportInitialize
         Private pending As XtraTabPage
         Public Shadows ReadOnly Property Appearance As New Utils.AppearanceObject
         Public ReadOnly Property AppearancePage As New PageAppearance
         Public Property HeaderOrientation As TabOrientation
         Public Shadows ReadOnly Property TabPages As XtraTabPageCollection
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
 
         Public Sub New()
             TabPages = New XtraTabPageCollection(Me)

@@ -92,11 +92,11 @@ Public Class JobTests
         Using h As New Harness(plugUnit:=False)
             Dim good As String = Path.Combine(h.Folder, "good.bin")
             File.Copy(Path.Combine(Harness.Root, "stubs", "example", Harness.Unit, "eeprom.bin"), good)
-            Dim short As String = Path.Combine(h.Folder, "short.bin")
-            File.WriteAllBytes(short, New Byte(131071 - 1) {})
+            Dim tooShort As String = Path.Combine(h.Folder, "short.bin")
+            File.WriteAllBytes(tooShort, New Byte(131071 - 1) {})
             ' What Load data does once its dialog returns a file.
             Dim refused As New TALLENIA.EEPROM_24LC1025
-            Assert.False(refused.LoadBin(short))
+            Assert.False(refused.LoadBin(tooShort))
             Dim loaded As New TALLENIA.EEPROM_24LC1025
             Assert.True(loaded.LoadBin(good))
             h.Field("ReadedEeprom") = loaded
