@@ -436,6 +436,8 @@ Partial Public Class Form1
         SetLanguage(My.Settings.Localization)
         ' Until a unit is attached only the file commands are enabled.
         ButtonsEnabled(False)
+        ' The CAL buttons show, and a status frame with a PT100 or PT1000 probe enables them.
+        Sinottico1.EnableCalibration = True
         progress_reset()
         BackgroundWorker1.RunWorkerAsync()
     End Sub

@@ -64,10 +64,10 @@ Friend Class Harness
     End Function
 
     ''' <summary>Runs the form's message loop until the condition holds.</summary>
-    Public Sub WaitFor(condition As Func(Of Boolean), Optional seconds As Integer = 30)
+    Public Sub WaitFor(condition As Func(Of Boolean), Optional seconds As Integer = 30, <Runtime.CompilerServices.CallerLineNumber> Optional line As Integer = 0)
         Dim limit As Date = Now.AddSeconds(seconds)
         Do Until condition()
-            If Now > limit Then Throw New TimeoutException("condition not met")
+            If Now > limit Then Throw New TimeoutException("condition of line " & line & " not met")
             Pump()
             Thread.Sleep(10)
         Loop

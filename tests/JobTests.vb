@@ -122,7 +122,7 @@ Public Class JobTests
             GetType(TALLENIA.sinottico).GetMethod("CheckBox1_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(s, {Nothing, EventArgs.Empty})
             h.WaitFor(Function() h.Log.Contains("cmd 0x19 value 0x02"))
             Assert.Equal(2, File.ReadAllBytes(h.DeviceFile(Harness.Unit, "status.bin"))(7))
-            h.WaitFor(Function() Ctl(Of Button)(s, "Button1").Enabled)
+            h.WaitFor(Function() Ctl(Of Button)(s, "Button1").Enabled AndAlso Ctl(Of Button)(s, "Button1").Visible)
             Ctl(Of Button)(s, "Button1").PerformClick()
             h.WaitFor(Function() h.Log.Contains("cmd 0x14"))
             Assert.Contains("AN1 PT100 Calibration: OK!", h.Messages)
@@ -134,7 +134,9 @@ Public Class JobTests
         Using h As New Harness()
             Dim p As TALLENIA.SmsUsersPanel = h.Form.SmsUsersPanel1
             Dim number = Ctl(Of TextBox)(p, "TextBox2_numero"), name = Ctl(Of TextBox)(p, "TextBox3_nome")
-            Dim errors = DirectCast(GetType(TALLENIA.SmsUsersPanel).GetField("ErrorProvider1", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(p), ErrorProvider)
+            Dim errors = DirectCast(GetType(TALLENIA.SmsUsersPanel).GetProperty("ErrorProvider1", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(p), ErrorProvider)
+            h.Form.XtraTabControl1.SelectedTabPage = h.Form.XtraTabPage2
+            h.Pump(300)
             name.Text = "Anna"
             Ctl(Of Button)(p, "Button1").PerformClick()
             Assert.Equal(English.GetString("urstr1"), errors.GetError(number))

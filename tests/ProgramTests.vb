@@ -22,45 +22,54 @@ Public Class ProgramTests
         End Using
     End Function
 
-    ''' <summary>Waits for the main window and gives it the keyboard.</summary>
-    Private Shared Sub FocusMainWindow(program As Process)
-        Dim window As String = ""
-        For i = 1 To 120
-            window = Xdotool("search --name ""TALLENIA V2.0.4""").Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries).LastOrDefault
-            If window IsNot Nothing OrElse program.HasExited Then Exit For
-            Threading.Thread.Sleep(250)
-        Next
-        Assert.False(String.IsNullOrEmpty(window), "the main window did not open")
-        Threading.Thread.Sleep(1000)
-        Xdotool("windowfocus --sync " & window)
-    End Sub
+    Private Shared Function MainWindows() As String()
+        Return Xdotool("search --name ""TALLENIA V2.0.4""").Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
+    End Function
 
-    <Fact>
-    Public Sub Job01_StartOpensTheMainWindowAndTheCommandLineSavesTheLanguage()
-        Dim home As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "tallenia-home-" & Guid.NewGuid.ToString("N"))).FullName
-        Using program As Process = Start(home, "/fr")
+    Private Shared Function NewHome() As String
+        Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "tallenia-home-" & Guid.NewGuid.ToString("N"))).FullName
+    End Function
+
+    ''' <summary>Starts the program, waits for its main window and gives it the keyboard.</summary>
+    Private Shared Sub RunProgram(home As String, arguments As String, whileOpen As Action(Of Process))
+        Dim before As String() = MainWindows()
+        Using program As Process = Start(home, arguments)
             Try
-                FocusMainWindow(program)
-                Dim config As String = Directory.GetFiles(home, "user.config", SearchOption.AllDirectories).Single
-                Assert.Matches("Localization""[^<]*>\s*<value>2</value>", File.ReadAllText(config))
+                Dim window As String = Nothing
+                For i = 1 To 120
+                    window = MainWindows.Except(before).LastOrDefault
+                    If window IsNot Nothing OrElse program.HasExited Then Exit For
+                    Threading.Thread.Sleep(250)
+                Next
+                Assert.False(window Is Nothing, "the main window did not open")
+                Threading.Thread.Sleep(2000)
+                Xdotool("windowfocus --sync " & window)
+                whileOpen(program)
             Finally
-                program.Kill()
+                If Not program.HasExited Then program.Kill()
             End Try
         End Using
     End Sub
 
     <Fact>
+    Public Sub Job01_StartOpensTheMainWindowAndTheCommandLineSavesTheLanguage()
+        Dim home As String = NewHome()
+        RunProgram(home, "/fr", Sub(program)
+                                    Dim config As String = Directory.GetFiles(home, "user.config", SearchOption.AllDirectories).Single
+                                    Assert.Matches("Localization""[^<]*>\s*<value>2</value>", File.ReadAllText(config))
+                                End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Job18_ExitEndsTheProgram()
-        Dim home As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "tallenia-home-" & Guid.NewGuid.ToString("N"))).FullName
-        Using program As Process = Start(home, "")
-            FocusMainWindow(program)
-            ' File menu, then its last item: Exit.
-            Xdotool("key alt+f")
-            Threading.Thread.Sleep(500)
-            Xdotool("key Up Return")
-            Assert.True(program.WaitForExit(20000), "the program did not end")
-            Assert.Equal(0, program.ExitCode)
-        End Using
+        RunProgram(NewHome(), "", Sub(program)
+                                      ' File menu, then its last item: Exit.
+                                      Xdotool("key alt+f")
+                                      Threading.Thread.Sleep(1000)
+                                      Xdotool("key Up Return")
+                                      Assert.True(program.WaitForExit(20000), "the program did not end")
+                                      Assert.Equal(0, program.ExitCode)
+                                  End Sub)
     End Sub
 
 End Class

@@ -69,6 +69,8 @@ Public Class TabJobTests
         Using h As New Harness()
             AssertPagesKept(h, 50, 51, 52, 53)
             Dim r As TALLENIA.RingUsersPanel = h.Form.RingUsersPanel1
+            h.Form.XtraTabControl1.SelectedTabPage = h.Form.XtraTabPage12
+            h.Pump(300)
             Ctl(Of TextBox)(r, "TextBox2_numero").Text = "+39777"
             Ctl(Of TextBox)(r, "TextBox3_nome").Text = "Gate"
             Ctl(Of Button)(r, "Button1").PerformClick()
@@ -97,6 +99,9 @@ Public Class TabJobTests
             Assert.Equal(5, page6(0))
             Assert.Equal({0, 1, 2, 0, 0, 3, 1}, page6.Skip(2).Take(7).Select(Function(b) CInt(b)).ToArray)
             Assert.Equal(12, h.WrittenPage(5)(1))
+            h.Form.XtraTabControl1.SelectedTabPage = h.Form.XtraTabPage6
+            h.Form.XtraTabControl2.SelectedTabPage = h.Form.XtraTabPage9
+            h.Pump(300)
             h.Form.ButtonSystemClock.PerformClick()
             h.WaitFor(Function() h.Log.Contains("cmd 0x35"))
             Assert.Contains("cmd 0x30", h.Log)
