@@ -60,7 +60,16 @@ Friend Class Harness
     ''' <summary>The unit's log, one line per report it received.</summary>
     Public Function Log(Optional device As String = Unit) As String
         Dim f As String = DeviceFile(device, "log.txt")
-        Return If(File.Exists(f), File.ReadAllText(f), "")
+        Return If(File.Exists(f), Text.Encoding.ASCII.GetString(ReadShared(f)), "")
+    End Function
+
+    ''' <summary>A device file, read without keeping the device from writing it meanwhile.</summary>
+    Public Shared Function ReadShared(name As String) As Byte()
+        Using stream As New FileStream(name, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
+            Dim data(CInt(stream.Length) - 1) As Byte
+            stream.Read(data, 0, data.Length)
+            Return data
+        End Using
     End Function
 
     ''' <summary>Runs the form's message loop until the condition holds.</summary>
@@ -107,7 +116,7 @@ Friend Class Harness
 
     ''' <summary>A page of the unit's EEPROM image as it is stored in the device folder.</summary>
     Public Function UnitPage(page As Integer) As Byte()
-        Return File.ReadAllBytes(DeviceFile(Unit, "eeprom.bin")).Skip(page * 64).Take(64).ToArray
+        Return ReadShared(DeviceFile(Unit, "eeprom.bin")).Skip(page * 64).Take(64).ToArray
     End Function
 
     ''' <summary>Answers each message box, and closes any other dialog half a second after it opened.</summary>

@@ -121,7 +121,7 @@ Public Class JobTests
             Ctl(Of CheckBox)(s, "CheckBox2").Checked = True
             GetType(TALLENIA.sinottico).GetMethod("CheckBox1_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(s, {Nothing, EventArgs.Empty})
             h.WaitFor(Function() h.Log.Contains("cmd 0x19 value 0x02"))
-            Assert.Equal(2, File.ReadAllBytes(h.DeviceFile(Harness.Unit, "status.bin"))(7))
+            h.WaitFor(Function() Harness.ReadShared(h.DeviceFile(Harness.Unit, "status.bin")).ElementAtOrDefault(7) = 2)
             h.WaitFor(Function() Ctl(Of Button)(s, "Button1").Enabled AndAlso Ctl(Of Button)(s, "Button1").Visible)
             Ctl(Of Button)(s, "Button1").PerformClick()
             h.WaitFor(Function() h.Log.Contains("cmd 0x14"))
