@@ -24,6 +24,6 @@ Partial Public NotInheritable Class AboutBox1
 
     Private Sub LogoPictureBox_Click(sender As System.Object, e As System.EventArgs) Handles LogoPictureBox.Click
         ' Each click writes to the same desktop file, replacing the previous copy.
-        Me.LogoPictureBox.Image.Save(My.Computer.FileSystem.SpecialDirectories.Desktop & "\ss.bmp")
+        Me.LogoPictureBox.Image.Save(IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.Desktop, "ss.bmp"))
     End Sub
 End Class

@@ -202,6 +202,9 @@ Partial Public Class Form1
             .SelectionFont = font
             .AppendText(linefeed)
             .SelectionFont = font
+            For Each dinput As DigitalInput In {Inputs1.DigitalInput1, Inputs1.DigitalInput2, Inputs1.DigitalInput3, Inputs1.DigitalInput4, Inputs1.DigitalInput5, Inputs1.DigitalInput6, Inputs1.DigitalInput7, Inputs1.DigitalInput8}
+                AddInputPrint(dinput)
+            Next
             .ResumeLayout()
             .Refresh()
             .Update()
@@ -267,11 +270,16 @@ Partial Public Class Form1
             ' and write stop the timer, so the poll pauses during transfers.
             If Button4Write.Enabled = True And TimerStatus.Enabled = True Then
                 ' WriteSettings builds its image from the form controls, so it is called on the UI
-                ' thread.
+                ' thread. Not while a number is being typed: reading a NumericUpDown's Value
+                ' commits its partial text under Mono.
                 b.InvokeControl(Of Form1)(Me, _
                  Sub(x As Form1)
 
-                     writesett = x.WriteSettings
+                     Dim focused As Control = x.ActiveControl
+                     Do While TypeOf focused Is ContainerControl AndAlso Not TypeOf focused Is NumericUpDown
+                         focused = DirectCast(focused, ContainerControl).ActiveControl
+                     Loop
+                     If Not TypeOf focused Is NumericUpDown Then writesett = x.WriteSettings
 
                  End Sub)
                 If ReadedEeprom IsNot Nothing AndAlso writesett IsNot Nothing Then
@@ -458,6 +466,8 @@ Partial Public Class Form1
             ' A file of another length is refused by LoadBin, and the tabs keep their data.
             Dim loaded As New EEPROM_24LC1025
             If loaded.LoadBin(dialog.FileName) Then
+                ' Page 0 (IMEI, purchase date) stays as read from the unit.
+                loaded.Pages(0).SetBytes(ReadedEeprom.Pages(0).ToBytes)
                 ReadedEeprom = loaded
                 LoadSettings()
                 Inputs1.SetSMSUsers(SmsUsersPanel1.GetUsersList)
@@ -501,11 +511,23 @@ Partial Public Class Form1
     End Sub
 
     Private Sub UsersGuideToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles UsersGuideToolStripMenuItem.Click
-        Process.Start(IO.Path.Combine(My.Application.Info.DirectoryPath, "UsersGuide.txt"))
+        OpenDocument(IO.Path.Combine(My.Application.Info.DirectoryPath, "UsersGuide.txt"))
     End Sub
 
     Private Sub QuickToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles QuickToolStripMenuItem.Click
-        Process.Start(IO.Path.Combine(My.Application.Info.DirectoryPath, "QuickReference.txt"))
+        OpenDocument(IO.Path.Combine(My.Application.Info.DirectoryPath, "QuickReference.txt"))
+    End Sub
+
+    ''' <summary>
+    ''' Opens a document with the system's opener: Windows' shell, elsewhere xdg-open, since Mono
+    ''' does not hand a document to the desktop.
+    ''' </summary>
+    Private Sub OpenDocument(ByVal file As String)
+        If Environment.OSVersion.Platform = PlatformID.Win32NT Then
+            Process.Start(file)
+        Else
+            Process.Start(New ProcessStartInfo("xdg-open", """" & file & """") With {.UseShellExecute = False})
+        End If
     End Sub
 
     Private Sub SmsUsersPanel1_UsersChanged(sender As Object, ByRef e As System.EventArgs) Handles SmsUsersPanel1.UsersChanged

@@ -396,7 +396,7 @@ Partial Class RingUsersPanel
         'NumericUpDown2
         '
         Me.NumericUpDown2.Anchor = System.Windows.Forms.AnchorStyles.Top
-        Me.NumericUpDown2.AutoSize = True
+        Me.NumericUpDown2.AutoSize = False
         Me.NumericUpDown2.Font = New System.Drawing.Font("Segoe UI", 8.25!)
         Me.NumericUpDown2.ForeColor = System.Drawing.SystemColors.ControlText
         Me.NumericUpDown2.Location = New System.Drawing.Point(10, 16)

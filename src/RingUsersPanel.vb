@@ -134,6 +134,7 @@ Public Class RingUsersPanel
                 ' end.
                 If modifyenabled = True Then
                     .Rows.Insert(lastmodifyindex, row)
+                    modifyenabled = False
                 Else
                     Me.DataGridView1.Rows.Add(row)
                 End If

@@ -482,7 +482,7 @@ Public Class sinottico
 
     Private Sub PictureBox1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         ' Writes ff.bmp to the desktop and replaces any file of that name.
-        PictureBox1.Image.Save(My.Computer.FileSystem.SpecialDirectories.Desktop + "\ff.bmp", Imaging.ImageFormat.Bmp)
+        PictureBox1.Image.Save(IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.Desktop, "ff.bmp"), Imaging.ImageFormat.Bmp)
     End Sub
 
     Public Class CalibrationEventArgs

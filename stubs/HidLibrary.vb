@@ -164,13 +164,18 @@ Namespace HidLibrary
         End Function
 
         ''' <summary>
-        ''' Carries out the report and keeps its reply for Read; False when the device is gone.
+        ''' Carries out the report and keeps its reply for Read; False when the device is gone, also
+        ''' when it goes while the report is carried out (its files can no longer be reached).
         ''' </summary>
         Public Function Write(data As Byte(), timeout As Integer) As Boolean
             SyncLock _lock
                 If Not IsConnected OrElse data Is Nothing OrElse data.Length < 2 Then Return False
                 _IsOpen = True
-                _reply = Answer(data)
+                Try
+                    _reply = Answer(data)
+                Catch ex As IOException
+                    Return False
+                End Try
                 Return True
             End SyncLock
         End Function

@@ -16,6 +16,8 @@ Friend Class Harness
     ''' <summary>The texts of the message boxes shown, each answered with Answer.</summary>
     Public ReadOnly Messages As New List(Of String)
     Public Answer As DialogResult = DialogResult.OK
+    ''' <summary>The file name typed into the next open or save dialog, which is then accepted.</summary>
+    Public FileName As String
     ''' <summary>The type names of the other dialogs shown.</summary>
     Public ReadOnly Shown As New List(Of String)
     Private ReadOnly opened As New Dictionary(Of Form, Date)
@@ -90,6 +92,18 @@ Friend Class Harness
         Loop While Now < limit
     End Sub
 
+    ''' <summary>Types a number as the keyboard does: the box focused, its text digit by digit while the
+    ''' program runs, then the focus moved on.</summary>
+    Public Sub TypeNumber(box As NumericUpDown, number As String)
+        box.Focus()
+        For i = 1 To number.Length
+            box.Controls.OfType(Of TextBox).First.Text = number.Substring(0, i)
+            Pump(300)
+        Next
+        Form.SelectNextControl(box, True, True, True, True)
+        Pump(300)
+    End Sub
+
     ''' <summary>Calls a private member of Form1 (a handler, LoadSettings, WriteSettings...).</summary>
     Public Function Invoke(name As String, ParamArray args As Object()) As Object
         Return GetType(TALLENIA.Form1).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(Form, args)
@@ -126,6 +140,10 @@ Friend Class Harness
                 Dim text As FieldInfo = open.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
                 Messages.Add(If(text IsNot Nothing, CStr(text.GetValue(open)), open.Text))
                 open.DialogResult = Answer
+            ElseIf FileName IsNot Nothing AndAlso open.Visible AndAlso open.AcceptButton IsNot Nothing Then
+                open.Controls.OfType(Of ComboBox).First(Function(box) box.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
+                FileName = Nothing
+                open.AcceptButton.PerformClick()
             ElseIf open IsNot Form AndAlso open.Visible Then
                 If Not opened.ContainsKey(open) Then
                     opened(open) = Now

@@ -59,13 +59,16 @@ Public Class JobTests
             Assert.Equal("356938035643809", Ctl(Of Label)(h.Form.Sinottico1, "LabelImei").Text)
             Assert.Equal(3, h.Form.SmsUsersPanel1.UsersCount)
             Assert.True(h.Form.TimerStatus.Enabled)
-            ' The unit stops answering: its folder is gone before the program notices the unplug.
-            GetType(TALLENIA.Form1).GetProperty("TALLENIA", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(h.Form, New HidLibrary.HidDevice(Path.Combine(h.Folder, "gone")))
-            h.Form.Button3Read.PerformClick()
-            h.WaitFor(Function() h.Messages.Count > 0)
+            ' The unit's files can't be reached inside a report, as when it goes away midway.
+            Using gone As New FileStream(h.DeviceFile(Harness.Unit, "eeprom.bin"), FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+                h.Form.Button3Read.PerformClick()
+                h.WaitFor(Function() h.Messages.Count > 0)
+            End Using
             Assert.Equal("READING ERROR!!", h.Messages(0))
             Assert.Equal("1234", h.Form.PasswordTextbox1.Text)
             Assert.Equal(3, h.Form.SmsUsersPanel1.UsersCount)
+            ' The unit is still there, so the form is not left locked.
+            h.WaitFor(Function() h.Form.Button4Write.Enabled AndAlso h.Form.XtraTabControl1.Enabled)
         End Using
     End Sub
 
@@ -89,23 +92,32 @@ Public Class JobTests
 
     <Fact>
     Public Sub Job06_LoadAndSaveDataFiles()
-        Using h As New Harness(plugUnit:=False)
-            Dim good As String = Path.Combine(h.Folder, "good.bin")
-            File.Copy(Path.Combine(Harness.Root, "stubs", "example", Harness.Unit, "eeprom.bin"), good)
+        Using h As New Harness()
+            Dim saved As String = Path.Combine(h.Folder, "saved.bin")
+            h.Form.PasswordTextbox1.Text = "5678"
+            h.FileName = saved
+            h.Form.Button2Save.PerformClick()
+            Dim image As Byte() = File.ReadAllBytes(saved)
+            Assert.Equal(131072, image.Length)
+            Assert.Equal("5678", Text(image, 64, 4))
+            Assert.Equal(h.UnitPage(42), image.Skip(42 * 64).Take(64))
+            ' A file of another length is refused: the tabs keep their data.
             Dim tooShort As String = Path.Combine(h.Folder, "short.bin")
             File.WriteAllBytes(tooShort, New Byte(131071 - 1) {})
-            ' What Load data does once its dialog returns a file.
-            Dim refused As New TALLENIA.EEPROM_24LC1025
-            Assert.False(refused.LoadBin(tooShort))
-            Dim loaded As New TALLENIA.EEPROM_24LC1025
-            Assert.True(loaded.LoadBin(good))
-            h.Field("ReadedEeprom") = loaded
-            h.Invoke("LoadSettings")
-            Assert.Equal("1234", h.Form.PasswordTextbox1.Text)
-            ' Save data writes WriteSettings' image: the same bytes for the pages the tabs hold.
-            Dim saved As Byte() = DirectCast(h.Invoke("WriteSettings"), TALLENIA.EEPROM_24LC1025).ToBytes
-            Assert.Equal(131072, saved.Length)
-            Assert.Equal(File.ReadAllBytes(good).Skip(64).Take(50 * 64), saved.Skip(64).Take(50 * 64))
+            h.Form.PasswordTextbox1.Text = "1111"
+            h.FileName = tooShort
+            h.Form.Button1Load.PerformClick()
+            Assert.Equal("1111", h.Form.PasswordTextbox1.Text)
+            h.FileName = saved
+            h.Form.LoadToolStripMenuItem.PerformClick()
+            Assert.Equal("5678", h.Form.PasswordTextbox1.Text)
+            ' The saved image's page 0 is blank: the unit's IMEI stays, on the status tab and through the next Write.
+            Dim imei As String = Text(h.UnitPage(0), 1, 15)
+            Assert.Equal(imei, Ctl(Of Label)(h.Form.Sinottico1, "LabelImei").Text)
+            h.Form.Button4Write.PerformClick()
+            h.WaitFor(Function() h.Log.Contains("cmd 0x07"))
+            Assert.Equal(imei, Text(h.UnitPage(0), 1, 15))
+            Assert.Equal("5678", Text(h.UnitPage(1), 0, 4))
         End Using
     End Sub
 

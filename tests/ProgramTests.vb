@@ -10,6 +10,8 @@ Public Class ProgramTests
         info.EnvironmentVariables("XDG_CONFIG_HOME") = Path.Combine(home, ".config")
         info.EnvironmentVariables("XDG_DATA_HOME") = Path.Combine(home, ".local", "share")
         info.EnvironmentVariables("TALLENIA_HID_DIR") = home
+        ' The program is single-instance through a pipe in the temp folder: its own keeps other copies apart.
+        info.EnvironmentVariables("TMPDIR") = Directory.CreateDirectory(Path.Combine(home, "tmp")).FullName
         info.EnvironmentVariables("MONO_IOMAP") = "all"
         Return Process.Start(info)
     End Function

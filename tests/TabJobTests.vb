@@ -28,12 +28,16 @@ Public Class TabJobTests
             AssertPagesKept(h, 3, 16, 17, 18, 19)
             Dim d As TALLENIA.DigitalInput = h.Form.Inputs1.DigitalInput2
             Assert.Equal(Text(h.UnitPage(18), 0, 60), Ctl(Of TextBox)(d, "TextBox01_inputclose").Text)
-            Ctl(Of NumericUpDown)(d, "NumericUpDown2_copen").Value = 9
+            h.Form.XtraTabControl1.SelectedTabPage = h.Form.XtraTabPage3
+            h.Form.Inputs1.XtraTabControl3.SelectedTabPage = h.Form.Inputs1.XtraTabPage2
+            h.Pump(300)
+            ' Typed while the change watcher runs.
+            h.TypeNumber(Ctl(Of NumericUpDown)(d, "NumericUpDown1_cclose"), "12")
             Ctl(Of CheckBox)(d, "CheckBoxSequential").Checked = True
             Ctl(Of ComboBox)(d, "ComboBoxSeqEvent").SelectedIndex = 1
             Ctl(Of TextBox)(d, "TextBox02_inputopen").Text = "DOOR OPEN"
             Dim page3 As Byte() = h.WrittenPage(3)
-            Assert.Equal(9, page3(7 + 1))
+            Assert.Equal(12, page3(7 + 0))
             Assert.Equal(3, page3(7 + 3))
             Assert.Equal(2, h.WrittenPage(6)(1))
             Assert.Equal("DOOR OPEN", Text(h.WrittenPage(19), 0, 64))
@@ -76,8 +80,22 @@ Public Class TabJobTests
             Ctl(Of Button)(r, "Button1").PerformClick()
             Assert.Equal("+39777", Text(h.WrittenPage(53), 0, 16))
             Assert.Equal("Gate", Text(h.WrittenPage(53), 16, 16))
+            ' Edit puts the user back in its place; a user added after it goes to the end.
+            Dim grid = Ctl(Of DataGridView)(r, "DataGridView1")
+            grid.ClearSelection()
+            grid.Rows(0).Selected = True
+            Ctl(Of Button)(r, "Button3").PerformClick()
+            Ctl(Of Button)(r, "Button1").PerformClick()
+            Ctl(Of TextBox)(r, "TextBox2_numero").Text = "+39888"
+            Ctl(Of TextBox)(r, "TextBox3_nome").Text = "Door"
+            Ctl(Of Button)(r, "Button1").PerformClick()
+            Assert.Equal(Text(h.UnitPage(51), 0, 16), Text(h.WrittenPage(51), 0, 16))
+            Assert.Equal("+39888", Text(h.WrittenPage(54), 0, 16))
             Ctl(Of RadioButton)(r, "RadioButton2").Checked = True
-            Ctl(Of NumericUpDown)(r, "NumericUpDown2").Value = 300
+            ' The pulse length box shows at its designer size, and takes what is typed.
+            Dim pulse As NumericUpDown = Ctl(Of NumericUpDown)(r, "NumericUpDown2")
+            Assert.True(pulse.Height >= 20, "pulse length box is " & pulse.Size.ToString)
+            h.TypeNumber(pulse, "300")
             Ctl(Of CheckBox)(r, "CheckBoxReply").Checked = True
             Ctl(Of TextBox)(r, "TextBox1").Text = "GATE OPENED"
             Dim page50 As Byte() = h.WrittenPage(50)
@@ -146,13 +164,40 @@ Public Class TabJobTests
 
     <Fact>
     Public Sub Job16_HelpDocumentsAndAboutBox()
+        Dim path As String = Environment.GetEnvironmentVariable("PATH")
         Using h As New Harness(plugUnit:=False)
-            Dim program As String = Path.GetDirectoryName(GetType(TALLENIA.Form1).Assembly.Location)
-            Assert.True(File.Exists(Path.Combine(program, "UsersGuide.txt")))
-            Assert.True(File.Exists(Path.Combine(program, "QuickReference.txt")))
+            ' The system's opener: a recording xdg-open first on PATH.
+            Dim opener As String = Directory.CreateDirectory(IO.Path.Combine(h.Folder, "bin")).FullName
+            Dim opened As String = IO.Path.Combine(h.Folder, "opened.txt")
+            File.WriteAllText(IO.Path.Combine(opener, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" >> '" & opened & "'" & vbLf)
+            Process.Start("chmod", "+x " & IO.Path.Combine(opener, "xdg-open")).WaitForExit()
+            Environment.SetEnvironmentVariable("PATH", opener & IO.Path.PathSeparator & path)
+            h.Form.UsersGuideToolStripMenuItem.PerformClick()
+            h.Form.QuickToolStripMenuItem.PerformClick()
+            Dim program As String = IO.Path.GetDirectoryName(GetType(TALLENIA.Form1).Assembly.Location)
+            h.WaitFor(Function() File.Exists(opened) AndAlso File.ReadAllLines(opened).Length = 2)
+            Assert.Contains(IO.Path.Combine(program, "UsersGuide.txt"), File.ReadAllLines(opened))
+            Assert.Contains(IO.Path.Combine(program, "QuickReference.txt"), File.ReadAllLines(opened))
             h.Form.AboutToolStripMenuItem.PerformClick()
             Assert.Contains("AboutBox1", h.Shown)
+            Dim about As TALLENIA.AboutBox1 = TALLENIA.My.MyProject.Forms.AboutBox1
+            Assert.Equal("Version 2.0.4", about.LabelVersion.Text)
+            ' The About logo and the status tab's picture are saved on the desktop.
+            Dim desktop As String = Microsoft.VisualBasic.FileIO.SpecialDirectories.Desktop
+            Dim made As Boolean = Not Directory.Exists(desktop)
+            Directory.CreateDirectory(desktop)
+            Try
+                GetType(TALLENIA.AboutBox1).GetMethod("LogoPictureBox_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(about, {Nothing, EventArgs.Empty})
+                GetType(TALLENIA.sinottico).GetMethod("PictureBox1_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(h.Form.Sinottico1, {Nothing, EventArgs.Empty})
+                Assert.True(File.Exists(IO.Path.Combine(desktop, "ss.bmp")))
+                Assert.True(File.Exists(IO.Path.Combine(desktop, "ff.bmp")))
+            Finally
+                File.Delete(IO.Path.Combine(desktop, "ss.bmp"))
+                File.Delete(IO.Path.Combine(desktop, "ff.bmp"))
+                If made Then Directory.Delete(desktop, True)
+            End Try
         End Using
+        Environment.SetEnvironmentVariable("PATH", path)
     End Sub
 
     <Fact>
@@ -167,6 +212,9 @@ Public Class TabJobTests
             Dim printed As RichTextBox = DirectCast(GetType(TALLENIA.Form1).GetProperty("RichTextBoxPrintCtrl1", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(h.Form), RichTextBox)
             Assert.Contains("CONFIGURAZIONE TALLENIA", printed.Text)
             Assert.Contains(h.Form.SmsUsersPanel1.GetUsersList(0).Number, printed.Text)
+            ' The digital inputs follow their heading: input 8's close text and users.
+            Assert.Contains(h.Form.Inputs1.DigitalInput8.GetInputCloseString.PadRight(60, "."c), printed.Text)
+            Assert.Matches("U8:(True|False) \s*$", printed.Text)
         End Using
     End Sub
 
