@@ -405,7 +405,6 @@ Partial Class RingUsersPanel
         Me.NumericUpDown2.Name = "NumericUpDown2"
         Me.NumericUpDown2.Size = New System.Drawing.Size(53, 22)
         Me.NumericUpDown2.TabIndex = 12
-        Me.NumericUpDown2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.NumericUpDown2.Value = New Decimal(New Integer() {5, 0, 0, 0})
         '
         'RadioButton2
