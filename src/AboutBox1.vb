@@ -12,7 +12,7 @@ Partial Public NotInheritable Class AboutBox1
         Me.Text = String.Format("About {0}", ApplicationTitle)
         ' Initialize all of the text displayed on the About Box.
         Me.LabelProductName.Text = My.Application.Info.ProductName
-        Me.LabelVersion.Text = String.Format("Version {0}", My.Application.Info.Version.ToString().Substring(0, 5))
+        Me.LabelVersion.Text = String.Format("Version {0}", My.Application.Info.Version.ToString(3))
         Me.LabelCopyright.Text = My.Application.Info.Copyright
         Me.LabelCompanyName.Text = My.Application.Info.CompanyName
         Me.TextBoxDescription.Text = My.Application.Info.Description

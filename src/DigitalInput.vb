@@ -183,14 +183,14 @@ Friend Class DigitalInput
         Return ret
     End Function
     ''' <summary>
-    ''' Sequential is CBool of the whole flag byte, so it is True when either the enabled bit or the
-    ''' OPEN event-mode bit is set.
+    ''' Sequential is the enabled bit (b0) of the flag byte alone; the OPEN event-mode bit (b1) does
+    ''' not count.
     ''' </summary>
     Public Function GetInputsSet() As InputSettings
         Return New InputSettings With {.CloseDelay = CInt(Me.NumericUpDown1_cclose.Value), _
                                        .OpenDelay = CInt(Me.NumericUpDown2_copen.Value), _
                                        .EnabledUsers = ByteConversion.Byte2Bits(GetUsers), _
-                                       .Sequential = CBool(GetSequential()), _
+                                       .Sequential = CBool(GetSequential() And 1), _
                                        .Link = GetLink()}
     End Function
     ''' <summary>

@@ -12,10 +12,10 @@ Partial Public Class Form1
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub Sinottico1_An2Calibrated(sender As Object, e As sinottico.CalibrationEventArgs) Handles Sinottico1.An2Calibrated
+    Private Async Sub Sinottico1_An2Calibrated(sender As Object, e As sinottico.CalibrationEventArgs) Handles Sinottico1.An2Calibrated
         ' The panel is disabled and status polling stopped so that no status request can run while
-        ' the calibration command goes out. Both are restored at the end on every path, including
-        ' when the unit is absent or disconnected.
+        ' the calibration command goes out and its reply is awaited. Both are restored at the end on
+        ' every path, including when the unit is absent or disconnected. OK shows only on a reply.
         Sinottico1.Enabled = False
         TimerStatus.Stop()
 
@@ -24,11 +24,11 @@ Partial Public Class Form1
                 If (e.calib_mode = sinottico.CalibrationEventArgs.Cmode.PT100) Then
                     ' Command &H15 with value 1 requests PT100 calibration of AN2. Any other mode
                     ' sends &H18, shown as PT1000.
-                    If USBWriteData(&H15, &H1) IsNot Nothing Then
+                    If (Await USBWriteData(&H15, &H1)) IsNot Nothing Then
                         MsgBox("AN2 PT100 Calibration: OK!")
                     End If
                 Else
-                    If USBWriteData(&H18, &H1) IsNot Nothing Then
+                    If (Await USBWriteData(&H18, &H1)) IsNot Nothing Then
                         MsgBox("AN2 PT1000 Calibration: OK!")
                     End If
                 End If
@@ -43,7 +43,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Input Analogico 1 calibrazione avvenuta
     ''' </summary>
-    Private Sub Sinottico1_An1Calibrated(sender As Object, e As sinottico.CalibrationEventArgs) Handles Sinottico1.An1Calibrated
+    Private Async Sub Sinottico1_An1Calibrated(sender As Object, e As sinottico.CalibrationEventArgs) Handles Sinottico1.An1Calibrated
         ' As for AN2: no status request runs while the command goes out.
         Sinottico1.Enabled = False
         TimerStatus.Stop()
@@ -51,11 +51,11 @@ Partial Public Class Form1
         If TALLENIA IsNot Nothing AndAlso TALLENIA.IsConnected Then
             ' Command &H14 calibrates AN1 for PT100, &H17 for PT1000.
             If (e.calib_mode = sinottico.CalibrationEventArgs.Cmode.PT100) Then
-                If USBWriteData(&H14, &H1) IsNot Nothing Then
+                If (Await USBWriteData(&H14, &H1)) IsNot Nothing Then
                     MsgBox("AN1 PT100 Calibration: OK!")
                 End If
             Else
-                If USBWriteData(&H17, &H1) IsNot Nothing Then
+                If (Await USBWriteData(&H17, &H1)) IsNot Nothing Then
                     MsgBox("AN1 PT1000 Calibration: OK!")
                 End If
             End If
@@ -770,6 +770,10 @@ Partial Public Class Form1
             If TALLENIA_BASE IsNot Nothing Then
                 TALLENIA_BASE.MonitorDeviceEvents = True
                 TALLENIA_BASE.OpenDevice(DeviceMode.NonOverlapped, DeviceMode.NonOverlapped)
+                If Not TALLENIA_BASE.IsOpen Then
+                    TALLENIA_BASE.Dispose()
+                    TALLENIA_BASE = Nothing
+                End If
             End If
         End If
 

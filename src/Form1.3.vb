@@ -75,7 +75,8 @@ Partial Public Class Form1
 
         With RichTextBoxPrintCtrl1
             .SelectionIndent = 10
-            Dim logicregtype As Integer
+            ' The input's event mode is its logic: CLOSED (False) is N.O., OPEN (True) inverted.
+            Dim logicregtype As Integer = Not dinput.GetLogicMode()
             Dim ddrg As String = ""
             Dim ddtx As String = ""
             If logicregtype Then 'N.O.
@@ -376,9 +377,6 @@ Partial Public Class Form1
         Me.Update()
         ButtonsEnabled(False, False)
         Eeprom = WriteSettings()
-        ' The image being written becomes the baseline for change detection, which clears the
-        ' orange marker.
-        ReadedEeprom = Eeprom
         Sinottico1.PrintLog(CurrentLanguage.GetString("work4"))
         ' Purchase is stamped only once: when it is still empty and an IMEI is known.
         If purchase = "" And Not imei = "" Then
@@ -409,6 +407,9 @@ Partial Public Class Form1
             End If
             PageNumber += 1
         Next
+        ' Only an image written whole becomes the baseline for change detection, which clears the
+        ' orange marker.
+        If Success Then ReadedEeprom = Eeprom
         If adminmode Then
             ' Admin mode ends after one write attempt, whether or not it succeeded.
             adminmode = False

@@ -100,10 +100,9 @@ Partial Public Class Form1
                 retry = 0
                 Do While retry < 3
                     If Form.TALLENIA.Write(buffer, 100) Then
-                        ' Each successful write resets retry, so the limit of three counts failed
-                        ' writes only.
-                        retry = 0
-                        Do
+                        ' Failed writes, empty reads and rejected replies all count towards the
+                        ' limit of three attempts.
+                        Do While retry < 3
                             Dim report As HidDeviceData = Form.TALLENIA.Read(1000)
                             If report IsNot Nothing Then
                                 Do
@@ -114,7 +113,7 @@ Partial Public Class Form1
                                         Case HidDeviceData.ReadStatus.NotConnected
                                             Form.UsbBusy = False
                                             Return Nothing
-                                        Case HidDeviceData.ReadStatus.ReadError
+                                        Case HidDeviceData.ReadStatus.ReadError, HidDeviceData.ReadStatus.WaitTimedOut, HidDeviceData.ReadStatus.WaitFail
                                             Form.UsbBusy = False
                                             Return Nothing
                                         Case HidDeviceData.ReadStatus.Success
@@ -124,6 +123,7 @@ Partial Public Class Form1
                                 ' A reply is accepted only when byte 61 holds 10. Any other reply
                                 ' leaves this loop, and the request is written again.
                                 If report.Data(61) <> 10 Then
+                                    retry += 1
                                     Exit Do
                                 End If
                                 Form.UsbBusy = False
@@ -181,7 +181,7 @@ Partial Public Class Form1
                                         Case HidDeviceData.ReadStatus.NotConnected
                                             Owner.UsbBusy = False
                                             Return Nothing
-                                        Case HidDeviceData.ReadStatus.ReadError
+                                        Case HidDeviceData.ReadStatus.ReadError, HidDeviceData.ReadStatus.WaitTimedOut, HidDeviceData.ReadStatus.WaitFail
                                             Owner.UsbBusy = False
                                             Return Nothing
                                         Case HidDeviceData.ReadStatus.Success
@@ -240,7 +240,7 @@ Partial Public Class Form1
                                         Case HidDeviceData.ReadStatus.NotConnected
                                             Owner.UsbBusy = False
                                             Return Nothing
-                                        Case HidDeviceData.ReadStatus.ReadError
+                                        Case HidDeviceData.ReadStatus.ReadError, HidDeviceData.ReadStatus.WaitTimedOut, HidDeviceData.ReadStatus.WaitFail
                                             Owner.UsbBusy = False
                                             Return Nothing
                                         Case HidDeviceData.ReadStatus.Success

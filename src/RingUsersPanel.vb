@@ -130,10 +130,10 @@ Public Class RingUsersPanel
                 row.Resizable = DataGridViewTriState.False
                 row.CreateCells(Me.DataGridView1, icoimage, Rowcount + 1, Numero, Nome)
                 row.Height = 18
-                ' After Edit, the row goes back at the index it was taken from instead of at the
-                ' end.
+                ' After Edit, the row goes back at the index it was taken from, or at the end when
+                ' rows deleted since leave fewer rows than that.
                 If modifyenabled = True Then
-                    .Rows.Insert(lastmodifyindex, row)
+                    .Rows.Insert(Math.Min(lastmodifyindex, .Rows.Count), row)
                     modifyenabled = False
                 Else
                     Me.DataGridView1.Rows.Add(row)

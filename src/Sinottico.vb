@@ -85,6 +85,7 @@ Public Class sinottico
         segn = My.Resources.signal_matrix
         gr = Graphics.FromImage(signal_image)
         gr.DrawImage(segn, New Rectangle(0, 0, 86, 49), New Rectangle(b * 86, 0, 86, 49), GraphicsUnit.Pixel)
+        segn.Dispose()
         gr.Dispose()
         gr = Nothing
         Return signal_image
@@ -114,6 +115,7 @@ Public Class sinottico
         gr.DrawImage(sourceimage, New Rectangle(lb * 5, 0, lb, lb), New Rectangle(offsety2 * 5, -b.b5 * 25 * (39 / 26), lb, lb), GraphicsUnit.Pixel)
         gr.DrawImage(sourceimage, New Rectangle(lb * 6, 0, lb, lb), New Rectangle(offsety2 * 6, -b.b6 * 25 * (39 / 26), lb, lb), GraphicsUnit.Pixel)
         gr.DrawImage(sourceimage, New Rectangle(lb * 7, 0, lb, lb), New Rectangle(offsety2 * 7, -b.b7 * 25 * (39 / 26), lb, lb), GraphicsUnit.Pixel)
+        sourceimage.Dispose()
         gr.Dispose()
         gr = Nothing
         Me.Update()
@@ -124,10 +126,14 @@ Public Class sinottico
         ' Values above 5 are ignored and the previous antenna image stays. The strip is read in
         ' reverse, so value 5 draws the tile at column 0.
         If (value > 5) Then Exit Sub
+        Dim previous As Image = LabelAntenna.Image
         LabelAntenna.Image = signal_matrix(5 - value)
+        If previous IsNot Nothing Then previous.Dispose()
     End Sub
     Private Sub setinputs(ByVal value As Byte)
+        Dim previous As Image = PictureBox1_ingressi.Image
         PictureBox1_ingressi.Image = inputs_matrix(value)
+        If previous IsNot Nothing Then previous.Dispose()
     End Sub
     Private Sub setrelays(ByVal value As Byte)
         ' Bits 0 to 3 drive relays 1 to 4. Setting Checked here redraws the button but does not
@@ -235,6 +241,7 @@ Public Class sinottico
             LabelSim.Visible = True
         Else
             PictureBox5_sim.Image = sim
+            LabelSim.Visible = False
         End If
         If (Val(barray(5))) Then
             'have been wrong password

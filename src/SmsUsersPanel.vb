@@ -55,7 +55,7 @@ Public Class SmsUsersPanel
             AddUser(TextBox2_numero.Text, TextBox3_nome.Text)
             test += 1
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -114,7 +114,7 @@ Public Class SmsUsersPanel
                 rowa.Height = 18
                 'Se è attivo il modifica usa il punto della modifica come indice
                 If Me.modifyenabled Then
-                    .Rows.Insert(Me.lastmodifyindex, rowa)
+                    .Rows.Insert(Math.Min(Me.lastmodifyindex, .Rows.Count), rowa)
                     Me.modifyenabled = False
                 Else
                     DataGridView1.Rows.Add(rowa)

@@ -4,7 +4,7 @@ Module Utilità
 
         If [event] Is Nothing Then Return
         For Each d As [Delegate] In [event].GetInvocationList()
-            Dim se As ComponentModel.ISynchronizeInvoke = CType(d.Target, ComponentModel.ISynchronizeInvoke)
+            Dim se As ComponentModel.ISynchronizeInvoke = TryCast(d.Target, ComponentModel.ISynchronizeInvoke)
             If se IsNot Nothing AndAlso se.InvokeRequired Then
                 ' Asynchronous: subscribers on another UI thread run after Raise returns, not
                 ' before.

@@ -19,18 +19,20 @@ Module fw_update_module
         Dim filezip As String = My.Application.Info.DirectoryPath & "\TALLENIA_V204.bin"
         Dim destfolder As String = My.Computer.FileSystem.SpecialDirectories.Temp & "\fwupd"
 
-        ' If the archive fails the check, nothing is extracted, and the paths below point at
-        ' whatever the folder already holds.
-        If ZipFile.CheckZip(filezip) Then
-            Using zip1 As ZipFile = ZipFile.Read(filezip)
-                For Each e As ZipEntry In zip1
-                    e.Password = "ZIP_PASSWORD_PLACEHOLDER"
-                    e.Extract(destfolder, ExtractExistingFileAction.OverwriteSilently)
-                Next
-            End Using
-        End If
-
         Try
+            ' If the archive fails the check, nothing is extracted and no loader is started on
+            ' whatever the folder already holds.
+            If ZipFile.CheckZip(filezip) Then
+                Using zip1 As ZipFile = ZipFile.Read(filezip)
+                    For Each e As ZipEntry In zip1
+                        e.Password = "ZIP_PASSWORD_PLACEHOLDER"
+                        e.Extract(destfolder, ExtractExistingFileAction.OverwriteSilently)
+                    Next
+                End Using
+            Else
+                Return False
+            End If
+
             blpath = destfolder + "\boot.exe"
             fwpath = destfolder + "\TALLENIA_P1_v204.hex"
             MsgBox(blpath)

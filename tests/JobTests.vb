@@ -138,6 +138,12 @@ Public Class JobTests
             Ctl(Of Button)(s, "Button1").PerformClick()
             h.WaitFor(Function() h.Log.Contains("cmd 0x14"))
             Assert.Contains("AN1 PT100 Calibration: OK!", h.Messages)
+            ' A command the unit can't carry out shows no OK.
+            Using gone As New FileStream(h.DeviceFile(Harness.Unit, "log.txt"), FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+                Ctl(Of Button)(s, "Button1").PerformClick()
+                h.WaitFor(Function() s.Enabled)
+            End Using
+            Assert.Single(h.Messages, "AN1 PT100 Calibration: OK!")
         End Using
     End Sub
 
@@ -171,6 +177,17 @@ Public Class JobTests
             h.Answer = DialogResult.Yes
             Ctl(Of Button)(p, "Button2").PerformClick()
             Assert.Equal(3, p.UsersCount)
+            ' Edit the third user, delete the first: Add then puts the contact at the end.
+            grid.ClearSelection()
+            grid.Rows(2).Selected = True
+            Ctl(Of Button)(p, "Button3").PerformClick()
+            grid.ClearSelection()
+            grid.Rows(0).Selected = True
+            Ctl(Of Button)(p, "Button2").PerformClick()
+            number.Text = "+39777"
+            name.Text = "Bruno"
+            Ctl(Of Button)(p, "Button1").PerformClick()
+            Assert.Equal("Bruno", p.GetUsersList(1).Name)
             For i = 1 To 6
                 number.Text = "+3900" & i
                 name.Text = "U" & i

@@ -41,6 +41,11 @@ Public Class TabJobTests
             Assert.Equal(3, page3(7 + 3))
             Assert.Equal(2, h.WrittenPage(6)(1))
             Assert.Equal("DOOR OPEN", Text(h.WrittenPage(19), 0, 64))
+            ' Sequential off with the OPEN event, which the link keeps: the settings say off.
+            Ctl(Of CheckBox)(d, "CheckBox1").Checked = True
+            Ctl(Of CheckBox)(d, "CheckBoxSequential").Checked = False
+            Assert.Equal(1, Ctl(Of ComboBox)(d, "ComboBoxSeqEvent").SelectedIndex)
+            Assert.False(d.GetInputsSet.Sequential)
         End Using
     End Sub
 
@@ -149,16 +154,21 @@ Public Class TabJobTests
             h.WaitFor(Function() h.Log.Contains("cmd 0x1A"))
             h.Form.Button9Factory.PerformClick()
             h.WaitFor(Function() h.Log.Contains("cmd 0x1B"))
-            ' The package lies beside the program.
-            Dim program As String = Path.GetDirectoryName(GetType(TALLENIA.Form1).Assembly.Location)
-            File.Copy(Path.Combine(Harness.Root, "src", "bin", "Debug", "net48", "TALLENIA_V204.bin"), Path.Combine(program, "TALLENIA_V204.bin"), True)
+            ' The package lies beside the program; a missing or damaged one starts no loader.
+            Dim package As String = Path.Combine(Path.GetDirectoryName(GetType(TALLENIA.Form1).Assembly.Location), "TALLENIA_V204.bin")
+            File.Delete(package)
             h.Plug("04D8_003C", "TALLENIA P1 BOOT")
             h.Invoke("TimerUSB_Tick", Nothing, EventArgs.Empty)
             h.WaitFor(Function() h.Form.Button7UpdateFw.Enabled)
+            h.Form.Button7UpdateFw.PerformClick()
+            File.WriteAllText(package, "damaged")
+            h.Form.Button7UpdateFw.PerformClick()
+            Assert.DoesNotContain(h.Messages, Function(m) m.StartsWith("Do you want"))
+            File.Copy(Path.Combine(Harness.Root, "src", "bin", "Debug", "net48", "TALLENIA_V204.bin"), package, True)
             h.Answer = DialogResult.Yes
             h.Form.Button7UpdateFw.PerformClick()
             h.WaitFor(Function() h.Log("04D8_003C").Contains("cmd 0x40"))
-            Assert.Contains("Do you want to update firmware?", h.Messages(2))
+            Assert.Contains("Do you want to update firmware?", h.Messages.Last)
         End Using
     End Sub
 
@@ -207,6 +217,9 @@ Public Class TabJobTests
             h.Form.Button4Write.PerformClick()
             h.WaitFor(Function() h.Log.Contains("cmd 0x03"))
             Assert.Contains("address 0 eeprom write", h.Log)
+            ' Input 8 alone reacts to the contact opening: its logic alone prints inverted.
+            Ctl(Of CheckBox)(h.Form.Inputs1.DigitalInput8, "CheckBoxSequential").Checked = True
+            Ctl(Of ComboBox)(h.Form.Inputs1.DigitalInput8, "ComboBoxSeqEvent").SelectedIndex = 1
             h.Form.PrintToolStripMenuItem.PerformClick()
             Assert.Contains("PrintPreviewDialog", h.Shown)
             Dim printed As RichTextBox = DirectCast(GetType(TALLENIA.Form1).GetProperty("RichTextBoxPrintCtrl1", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(h.Form), RichTextBox)
@@ -215,6 +228,7 @@ Public Class TabJobTests
             ' The digital inputs follow their heading: input 8's close text and users.
             Assert.Contains(h.Form.Inputs1.DigitalInput8.GetInputCloseString.PadRight(60, "."c), printed.Text)
             Assert.Matches("U8:(True|False) \s*$", printed.Text)
+            Assert.Equal(2, RegularExpressions.Regex.Matches(printed.Text, "\(logic inverted\)").Count)
         End Using
     End Sub
 
