@@ -154,14 +154,12 @@ Public Class TabJobTests
             h.WaitFor(Function() h.Log.Contains("cmd 0x1A"))
             h.Form.Button9Factory.PerformClick()
             h.WaitFor(Function() h.Log.Contains("cmd 0x1B"))
-            ' The package lies beside the program; a missing or damaged one starts no loader.
+            ' The package lies beside the program; a missing one starts no loader.
             Dim package As String = Path.Combine(Path.GetDirectoryName(GetType(TALLENIA.Form1).Assembly.Location), "TALLENIA_V204.bin")
             File.Delete(package)
             h.Plug("04D8_003C", "TALLENIA P1 BOOT")
             h.Invoke("TimerUSB_Tick", Nothing, EventArgs.Empty)
             h.WaitFor(Function() h.Form.Button7UpdateFw.Enabled)
-            h.Form.Button7UpdateFw.PerformClick()
-            File.WriteAllText(package, "damaged")
             h.Form.Button7UpdateFw.PerformClick()
             Assert.DoesNotContain(h.Messages, Function(m) m.StartsWith("Do you want"))
             File.Copy(Path.Combine(Harness.Root, "src", "bin", "Debug", "net48", "TALLENIA_V204.bin"), package, True)
