@@ -137,7 +137,7 @@ Public Class JobTests
             h.WaitFor(Function() Ctl(Of Button)(s, "Button1").Enabled AndAlso Ctl(Of Button)(s, "Button1").Visible)
             Ctl(Of Button)(s, "Button1").PerformClick()
             h.WaitFor(Function() h.Log.Contains("cmd 0x14"))
-            Assert.Contains("AN1 PT100 Calibration: OK!", h.Messages)
+            h.WaitFor(Function() h.Messages.Contains("AN1 PT100 Calibration: OK!"))
             ' A command the unit can't carry out shows no OK.
             Using gone As New FileStream(h.DeviceFile(Harness.Unit, "log.txt"), FileMode.Open, FileAccess.ReadWrite, FileShare.None)
                 Ctl(Of Button)(s, "Button1").PerformClick()
