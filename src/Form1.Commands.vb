@@ -3,15 +3,9 @@ Imports System.Threading
 
 Imports HidLibrary
 Imports Ionic.Zip
-Imports  dn = System.Convert
-Imports b = TALLENIA.Utilità
 Imports System.Linq
 
-Imports Talletro.ASCIICodepage
-Imports Talletro.ASCIICodepage.AsciiToByteConverter
-
 Imports System.Text
-Imports ts = System.Threading
 
 Imports System.ComponentModel
 
@@ -32,14 +26,14 @@ Partial Public Class Form1
         Me.SetPrintDocument()
         ' Printing starts again from character 0. Without this reset, a second preview would
         ' resume where the previous one stopped.
-        CheckPrint = 0        
+        checkPrint = 0        
     End Sub
     '*************************************************************************************************************
     '*************************************************************************************************************
     Private Sub PrintDocument1_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         ' Print returns the index of the first character that did not fit. That index is kept as
         ' the start for the next page.
-        checkPrint = RichTextBoxPrintCtrl1.Print(CheckPrint, RichTextBoxPrintCtrl1.TextLength, e)
+        checkPrint = RichTextBoxPrintCtrl1.Print(checkPrint, RichTextBoxPrintCtrl1.TextLength, e)
         ' More pages are requested until that index reaches the end of the text.
         If (checkPrint < RichTextBoxPrintCtrl1.TextLength) Then
             e.HasMorePages = True
@@ -52,7 +46,6 @@ Partial Public Class Form1
     '*************************************************************************************************************
     Private Sub AddInputPrint(ByVal dinput As DigitalInput)
         Dim fontfam As System.Drawing.FontFamily = Me.Font.FontFamily
-        Dim fnts() As FontFamily
         Dim InstalledFontCollection1 As _
           New System.Drawing.Text.InstalledFontCollection
         ' Takes whichever of Consolas or Courier New comes first in the installed list, and falls
@@ -67,8 +60,6 @@ Partial Public Class Form1
                 Exit For
             End If
         Next
-        Dim fontTitusers As Font = New Font(fontfam.Name, 12, FontStyle.Bold, GraphicsUnit.Point)
-        Dim fonttitleinputs As Font = New Font(fontfam.Name, 8, FontStyle.Bold, GraphicsUnit.Point)
         Dim font As Font = New Font(fontfam.Name, 8, FontStyle.Regular, GraphicsUnit.Point)
         Dim linefeed As String = ControlChars.NewLine
         Dim txt As String = vbCrLf & vbCrLf
@@ -77,21 +68,20 @@ Partial Public Class Form1
             .SelectionIndent = 10
             ' The input's event mode is its logic: CLOSED (False) is N.O., OPEN (True) inverted.
             Dim logicregtype As Integer = Not dinput.GetLogicMode()
-            Dim ddrg As String = ""
-            Dim ddtx As String = ""
+            Dim closeTitle As String = ""
+            Dim openTitle As String = ""
             If logicregtype Then 'N.O.
-                ddrg = CurrentLanguage.GetString("distr4")
-                ddtx = CurrentLanguage.GetString("distr3")
+                closeTitle = CurrentLanguage.GetString("distr4")
+                openTitle = CurrentLanguage.GetString("distr3")
             Else
-                ddrg = CurrentLanguage.GetString("distr3") & " (logic inverted)"
-                ddtx = CurrentLanguage.GetString("distr4") & " (logic inverted)"
+                closeTitle = CurrentLanguage.GetString("distr3") & " (logic inverted)"
+                openTitle = CurrentLanguage.GetString("distr4") & " (logic inverted)"
             End If
 
-            Dim ldist As String = CurrentLanguage.GetString("distr2")
-            Dim lmast1 As String = CurrentLanguage.GetString("mastr2")
-            Dim lmast As String = CurrentLanguage.GetString("mastr1")
+            Dim delayLabel As String = CurrentLanguage.GetString("distr2")
+            Dim usersLabel As String = CurrentLanguage.GetString("mastr1")
             .SelectionFont = font
-            .AppendText(ddrg + ":")
+            .AppendText(closeTitle + ":")
             .SelectionFont = font
             .AppendText(linefeed)
             .SelectionFont = font
@@ -99,22 +89,22 @@ Partial Public Class Form1
             ' The delay value then lines up in the same column.
             .AppendText(dinput.GetInputCloseString.PadRight(60, ".") + "       ")
             .SelectionFont = font
-            .AppendText(ldist + "= ")
+            .AppendText(delayLabel + "= ")
 
             .SelectionFont = font
             .AppendText(dinput.GetInputsSet.CloseDelay & "s" & linefeed)
             .SelectionFont = font
-            .AppendText(ddtx + ":")
+            .AppendText(openTitle + ":")
             .SelectionFont = font
             .AppendText(linefeed)
             .SelectionFont = font
             .AppendText(dinput.GetInputOpenString.PadRight(60, ".") + "       ")
             .SelectionFont = font
-            .AppendText(ldist + "= ")
+            .AppendText(delayLabel + "= ")
             .SelectionFont = font
             .AppendText(dinput.GetInputsSet.OpenDelay & "s" & linefeed)
             .SelectionFont = font
-            .AppendText(lmast + "= ")
+            .AppendText(usersLabel + "= ")
             .SelectionFont = font
             ' Bits b0 to b7 of EnabledUsers are printed as U1 to U8, one flag per SMS user.
             .AppendText("U1:" + CBool(dinput.GetInputsSet.EnabledUsers.b0).ToString + " ")
@@ -140,7 +130,6 @@ Partial Public Class Form1
     '*************************************************************************************************************
     Private Sub SetPrintDocument()
         Dim fontfam As System.Drawing.FontFamily = Me.Font.FontFamily
-        Dim fnts() As FontFamily
         Dim InstalledFontCollection1 As _
           New System.Drawing.Text.InstalledFontCollection
         For Each fam As FontFamily In InstalledFontCollection1.Families
@@ -235,13 +224,13 @@ Partial Public Class Form1
         ' The product string decides the boot mode. "P1" is tested before "P2", so a string
         ' containing both counts as P1.
         TALLENIA_BOOT.ReadProduct(bootinfo)
-        Dim ss As String = ByteConversion.BytesToAscii(bootinfo)
-        If ss.Contains("P1") Then
+        Dim product As String = ByteConversion.BytesToAscii(bootinfo)
+        If product.Contains("P1") Then
             Boot = enbootmode.p1mode
             ' Only P1 mode raises BootAttached, which is what enables the firmware update button.
-            b.Raise(BootAttachedEvent, New Object() {Me, New EventArgs})
+            Raise(BootAttachedEvent, New Object() {Me, New EventArgs})
             Sinottico1.SetUsbInfo("TALLENIA_P1_BOOT", 100, Hex(TALLENIA_BOOT.Attributes.Version))
-        ElseIf ss.Contains("P2") Then
+        ElseIf product.Contains("P2") Then
             Boot = enbootmode.p2mode
             Sinottico1.SetUsbInfo("TALLENIA_P2_BOOT", 100, Hex(TALLENIA_BOOT.Attributes.Version))
         Else
@@ -273,7 +262,7 @@ Partial Public Class Form1
                 ' WriteSettings builds its image from the form controls, so it is called on the UI
                 ' thread. Not while a number is being typed: reading a NumericUpDown's Value
                 ' commits its partial text under Mono.
-                b.InvokeControl(Of Form1)(Me, _
+                InvokeControl(Of Form1)(Me, _
                  Sub(x As Form1)
 
                      Dim focused As Control = x.ActiveControl
@@ -284,30 +273,28 @@ Partial Public Class Form1
 
                  End Sub)
                 If ReadedEeprom IsNot Nothing AndAlso writesett IsNot Nothing Then
-                    Dim ddiff As Boolean = False
+                    Dim changed As Boolean = False
                     Dim i As Integer = 1
                     ' Pages 1 to 400 are compared on their first 60 bytes. Page 0 is never
                     ' compared, so changes there do not light the marker.
                     Do
-                        Dim dd1() As Byte = ReadedEeprom.Pages(i).ToBytes
-                        Dim dd2() As Byte = writesett.Pages(i).ToBytes
-                        If ByteConversion.ByteArrayCompare(dd1, dd2, 60) = False Then
-                            ddiff = True
+                        If ByteConversion.ByteArrayCompare(ReadedEeprom.Pages(i).ToBytes, writesett.Pages(i).ToBytes, 60) = False Then
+                            changed = True
                             ' One differing page is enough to mark unsaved changes, so the loop
                             ' stops there.
                             Exit Do
                         End If
                         i += 1
                     Loop Until i > 400
-                    If ddiff Then
-                        b.InvokeControl(Of System.Windows.Forms.ToolStrip)(ToolStrip1, _
+                    If changed Then
+                        InvokeControl(Of System.Windows.Forms.ToolStrip)(ToolStrip1, _
                           Sub(x As ToolStrip)
                               ' This is item index 4 of ToolStrip1. Reordering the strip moves the
                               ' orange marker to another button.
                               x.Items(4).BackColor = Color.Orange
                           End Sub)
                     Else
-                        b.InvokeControl(Of System.Windows.Forms.ToolStrip)(ToolStrip1, _
+                        InvokeControl(Of System.Windows.Forms.ToolStrip)(ToolStrip1, _
                          Sub(x As ToolStrip)
                              x.Items(4).BackColor = SystemColors.Control
                          End Sub)
@@ -332,7 +319,6 @@ Partial Public Class Form1
         ButtonsEnabled(False, False)
         Dim Eeprom2 As EEPROM_24LC1025 = New EEPROM_24LC1025
         progress_reset()
-        Dim Attempts As Integer = 0
         Dim pidx As Integer = 0
         Dim errflag As Boolean = False
         ' Addresses 0 to 22400 in steps of 64 give 351 blocks, stored as pages 0 to 350.
@@ -389,11 +375,11 @@ Partial Public Class Form1
         Dim Stride As Integer = 64
         ' Normally writing starts at address 64 with page 1, leaving page 0 on the board
         ' untouched. Admin mode or the first start also writes page 0 from address 0.
-        If adminmode Or firsstart Then
+        If adminmode Or firstStart Then
             Stride = 0
             PageNumber = 0
             ' Cleared so that only the first write after start includes page 0.
-            firsstart = False
+            firstStart = False
         End If
         Dim Success As Boolean
         ' Page numbers follow the address, so page equals address / 64 in both modes.

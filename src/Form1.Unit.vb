@@ -471,9 +471,8 @@ Partial Public Class Form1
         purchase = BytesToAscii(SubBytes(ReadedEeprom.Pages(0).ToBytes, 16, 10))
         Sinottico1.setinfo(imei, purchase)
 
-        Dim tmp As String = BytesToAscii(SubBytes(ReadedEeprom.Pages(1).ToBytes, 0, 4))
         ' The first 4 bytes of page 1 are the password, padded with '0' to 4 characters.
-        PasswordTextbox1.Text = tmp.PadRight(4, "0"c)
+        PasswordTextbox1.Text = BytesToAscii(SubBytes(ReadedEeprom.Pages(1).ToBytes, 0, 4)).PadRight(4, "0"c)
 
         Credit1.SetCredit(ReadedEeprom.Pages(2).ToBytes)
         Inputs1.SetSettings(ReadedEeprom.Pages(3).ToBytes)
@@ -598,7 +597,7 @@ Partial Public Class Form1
 
                     r.Pages(0).SetBytes(tmpPage)
 
-                    firsstart = True
+                    firstStart = True
 
                 End If
             End If

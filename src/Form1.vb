@@ -65,7 +65,7 @@ Partial Public Class Form1
     Friend WithEvents upgradeproc As Process
     Dim yi As Integer
 
-    Dim firsstart As Boolean
+    Dim firstStart As Boolean
     Dim bootmode As Boolean
     Public Event UsbAttached As UsbAttachedEventHandler
     Public Event UsbDetached As UsbDetachedEventHandler
