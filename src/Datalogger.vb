@@ -1,7 +1,7 @@
 Imports System.Resources
 Public Class Datalogger
 
-    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1_enabled.CheckedChanged
+    Private Sub CheckBox1_enabled_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1_enabled.CheckedChanged
         If CheckBox1_enabled.Checked Then
             TableLayoutPanel1.Enabled = True
             Label2_sampling.Enabled = True

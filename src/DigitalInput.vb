@@ -4,10 +4,10 @@ Friend Class DigitalInput
     Private seq_enabled As Integer
     Private index As Integer
     Private input_number As Integer
-    Private t1 As String
-    Private t2 As String
-    Private t3 As String
-    Private t4 As String
+    Private closeCaption As String
+    Private openCaption As String
+    Private sequentialCloseCaption As String
+    Private sequentialOpenCaption As String
 
 
     Public Sub New()
@@ -34,8 +34,8 @@ Friend Class DigitalInput
     End Sub
     ''' <summary>
     ''' While the link box is unchecked, every toggle of sequential mode resets the event mode to
-    ''' the first item. The labels show t1/t2 or t3/t4, which stay Nothing until SetLanguage runs,
-    ''' so they are blank before that.
+    ''' the first item. The labels show the close and open captions or their sequential ones,
+    ''' which stay Nothing until SetLanguage runs, so they are blank before that.
     ''' </summary>
     Private Sub CheckBoxSequential_CheckedChanged(sender As Object, e As System.EventArgs) Handles CheckBoxSequential.CheckedChanged
         Label1.Enabled = CheckBoxSequential.Checked
@@ -43,11 +43,11 @@ Friend Class DigitalInput
         ComboBoxSeqEvent.Enabled = CheckBoxSequential.Checked
         If CheckBoxSequential.Checked = False Then
 
-            Me.Label4_sms_close.Text = Me.t1
-            Me.Label5_sms_open.Text = Me.t2
+            Me.Label4_sms_close.Text = Me.closeCaption
+            Me.Label5_sms_open.Text = Me.openCaption
         Else
-            Me.Label4_sms_close.Text = Me.t3
-            Me.Label5_sms_open.Text = Me.t4
+            Me.Label4_sms_close.Text = Me.sequentialCloseCaption
+            Me.Label5_sms_open.Text = Me.sequentialOpenCaption
         End If
     End Sub
     Function UppercaseFirstLetter(ByVal val As String) As String
@@ -67,17 +67,17 @@ Friend Class DigitalInput
         Me.Label1_input.Text = man.GetString("distr1") & " " & index
         Me.Label2_delay.Text = UppercaseFirstLetter(man.GetString("distr2"))
         Me.Label3_delay.Text = UppercaseFirstLetter(man.GetString("distr2"))
-        t1 = man.GetString("distr4")
-        t2 = man.GetString("distr3")
-        t3 = man.GetString("var14")
-        t4 = man.GetString("var15")
+        closeCaption = man.GetString("distr4")
+        openCaption = man.GetString("distr3")
+        sequentialCloseCaption = man.GetString("var14")
+        sequentialOpenCaption = man.GetString("var15")
         If CheckBoxSequential.Checked = False Then
 
-            Me.Label4_sms_close.Text = Me.t1
-            Me.Label5_sms_open.Text = Me.t2
+            Me.Label4_sms_close.Text = Me.closeCaption
+            Me.Label5_sms_open.Text = Me.openCaption
         Else
-            Me.Label4_sms_close.Text = Me.t3
-            Me.Label5_sms_open.Text = Me.t4
+            Me.Label4_sms_close.Text = Me.sequentialCloseCaption
+            Me.Label5_sms_open.Text = Me.sequentialOpenCaption
         End If
         ' input_number is set by SetInputIndex, so call that first or the title and link group
         ' show 0.

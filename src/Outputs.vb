@@ -6,7 +6,7 @@ Public Class Outputs
     Private Sub TextBox01_R1close_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox01_R1close.KeyPress, TextBox02_R1open.KeyPress, TextBox03_R2close.KeyPress, TextBox04_R2open.KeyPress, TextBox05_R3close.KeyPress, TextBox06_R3open.KeyPress, TextBox07_R4close.KeyPress, TextBox08_R4open.KeyPress
         ' Accepts only space through tilde (0x20 to 0x7E) plus backspace (8); any other key
         ' character is swallowed. The And and Or here evaluate both sides.
-        If (e.KeyChar >= " "c And e.KeyChar <= "~"c) Or e.KeyChar = ChrW(8) Then
+        If (e.KeyChar >= " "c And e.KeyChar <= "~"c) Or e.KeyChar = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True

@@ -27,19 +27,19 @@ Public Class RingUsersPanel
         Function ToBytes() As Byte()
             ' Bytes not written below stay zero, so with a 35-byte text, bytes 39 to 63 are always
             ' zero.
-            Dim bb(63) As Byte
-            bb(0) = mode
-            bb(1) = pulsehb
-            bb(2) = pulselb
-            bb(3) = reply
+            Dim bytes(63) As Byte
+            bytes(0) = mode
+            bytes(1) = pulsehb
+            bytes(2) = pulselb
+            bytes(3) = reply
             Dim i As Integer = 0
             ' The text is copied from offset 4, so smspulse must be no longer than 60 bytes to fit
             ' the 64-byte buffer.
             For Each c As Byte In smspulse
-                bb(4 + i) = smspulse(i)
+                bytes(4 + i) = smspulse(i)
                 i += 1
             Next
-            Return bb
+            Return bytes
         End Function
     End Structure
     Sub SetLanguage(ByVal man As Resources.ResourceManager)

@@ -97,24 +97,24 @@ Public Class sinottico
         Dim sourceimage As Bitmap
         Dim lb As Integer
         Dim gr As Graphics
-        Dim offsety2 As Integer
+        Dim offsetx As Integer
         sourceimage = My.Resources.matrix_inputs
         gr = Graphics.FromImage(temp)
         lb = 39
-        offsety2 = lb
+        offsetx = lb
         ' The input byte is inverted before drawing, so Clear's 255 draws every input tile from
         ' row 0.
         b.Val = Not b.Val
         ' Each input has a 39-pixel tile at x = 39*n. The vertical offset is 25*39/26 = 37.5
         ' pixels per bit.
         gr.DrawImage(sourceimage, New Rectangle(0, 0, lb, lb), New Rectangle(0, -b.b0 * 25 * (39 / 26), lb, lb), GraphicsUnit.Pixel)
-        gr.DrawImage(sourceimage, New Rectangle(lb, 0, lb, lb), New Rectangle(offsety2, -b.b1 * 25 * (39 / 26), lb, lb), GraphicsUnit.Pixel)
-        gr.DrawImage(sourceimage, New Rectangle(lb * 2, 0, lb, lb), New Rectangle(offsety2 * 2, -b.b2 * 25 * (39 / 26), lb, lb), GraphicsUnit.Pixel)
-        gr.DrawImage(sourceimage, New Rectangle(lb * 3, 0, lb, lb), New Rectangle(offsety2 * 3, -b.b3 * 25 * (39 / 26), lb, lb), GraphicsUnit.Pixel)
-        gr.DrawImage(sourceimage, New Rectangle(lb * 4, 0, lb, lb), New Rectangle(offsety2 * 4, -b.b4 * 25 * (39 / 26), lb, lb), GraphicsUnit.Pixel)
-        gr.DrawImage(sourceimage, New Rectangle(lb * 5, 0, lb, lb), New Rectangle(offsety2 * 5, -b.b5 * 25 * (39 / 26), lb, lb), GraphicsUnit.Pixel)
-        gr.DrawImage(sourceimage, New Rectangle(lb * 6, 0, lb, lb), New Rectangle(offsety2 * 6, -b.b6 * 25 * (39 / 26), lb, lb), GraphicsUnit.Pixel)
-        gr.DrawImage(sourceimage, New Rectangle(lb * 7, 0, lb, lb), New Rectangle(offsety2 * 7, -b.b7 * 25 * (39 / 26), lb, lb), GraphicsUnit.Pixel)
+        gr.DrawImage(sourceimage, New Rectangle(lb, 0, lb, lb), New Rectangle(offsetx, -b.b1 * 25 * (39 / 26), lb, lb), GraphicsUnit.Pixel)
+        gr.DrawImage(sourceimage, New Rectangle(lb * 2, 0, lb, lb), New Rectangle(offsetx * 2, -b.b2 * 25 * (39 / 26), lb, lb), GraphicsUnit.Pixel)
+        gr.DrawImage(sourceimage, New Rectangle(lb * 3, 0, lb, lb), New Rectangle(offsetx * 3, -b.b3 * 25 * (39 / 26), lb, lb), GraphicsUnit.Pixel)
+        gr.DrawImage(sourceimage, New Rectangle(lb * 4, 0, lb, lb), New Rectangle(offsetx * 4, -b.b4 * 25 * (39 / 26), lb, lb), GraphicsUnit.Pixel)
+        gr.DrawImage(sourceimage, New Rectangle(lb * 5, 0, lb, lb), New Rectangle(offsetx * 5, -b.b5 * 25 * (39 / 26), lb, lb), GraphicsUnit.Pixel)
+        gr.DrawImage(sourceimage, New Rectangle(lb * 6, 0, lb, lb), New Rectangle(offsetx * 6, -b.b6 * 25 * (39 / 26), lb, lb), GraphicsUnit.Pixel)
+        gr.DrawImage(sourceimage, New Rectangle(lb * 7, 0, lb, lb), New Rectangle(offsetx * 7, -b.b7 * 25 * (39 / 26), lb, lb), GraphicsUnit.Pixel)
         sourceimage.Dispose()
         gr.Dispose()
         gr = Nothing
@@ -164,20 +164,19 @@ Public Class sinottico
         LabelCredit.Text = daux
     End Sub
     Private Sub setbattery(ByVal value As Single)
-        Dim tmp As System.Int32 = value
         Dim index As Integer
-        Dim btmp As Integer
-        Dim btmp2 As Single
+        Dim percent As Integer
+        Dim volts As Single
         ' Example: a raw 2048 gives 2048*3.6/4095 = 1.80 V. That is 85% after truncation, which is
         ' image index 5.
-        btmp2 = value * 3.6 / 4095
-        btmp = Fix(btmp2 * 100 / 2.1)
+        volts = value * 3.6 / 4095
+        percent = Fix(volts * 100 / 2.1)
         ' Without this cap, a reading above 2.1 V would give an index above 6 and fall outside the
         ' seven battery images.
-        If (btmp > 100) Then btmp = 100
-        LabelBattery.Text = btmp & "%"
-        index = Fix(btmp * 6 / 100)
-        PictureBox3_batteria.Tag = btmp2.ToString("0.00") + "V"
+        If (percent > 100) Then percent = 100
+        LabelBattery.Text = percent & "%"
+        index = Fix(percent * 6 / 100)
+        PictureBox3_batteria.Tag = volts.ToString("0.00") + "V"
         ToolTip1.SetToolTip(PictureBox3_batteria, PictureBox3_batteria.Tag)
         PictureBox3_batteria.Image = ImageList_battery.Images(index)
     End Sub
@@ -371,7 +370,6 @@ Public Class sinottico
     End Sub
 
     Public Function GetRelayStatus() As Byte
-        Dim val As Byte
         Dim Kb0 As Byte
         Dim Kb1 As Byte
         Dim Kb2 As Byte
@@ -398,8 +396,7 @@ Public Class sinottico
         End If
         ' Each term is 0 when its bit is off, otherwise 2, 4 or 8. With all four on, the result is
         ' 1+2+4+8 = 15.
-        val = Kb0 + (2 * Kb1) ^ 1 + (2 * Kb2) ^ 2 + (2 * Kb3) ^ 3
-        Return val
+        Return Kb0 + (2 * Kb1) ^ 1 + (2 * Kb2) ^ 2 + (2 * Kb3) ^ 3
     End Function
     Public WriteOnly Property ButtonEnabled() As Boolean
         Set(value As Boolean)

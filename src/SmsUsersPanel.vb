@@ -68,9 +68,9 @@ Public Class SmsUsersPanel
             For Each row As DataGridViewRow In Me.DataGridView1.SelectedRows
                 Me.DataGridView1.Rows.Remove(row)
             Next
-            For Each dataG In DataGridView1.Rows
+            For Each row In DataGridView1.Rows
                 i += 1
-                dataG.Cells(1).Value = i
+                row.Cells(1).Value = i
             Next
             TextBox2_numero.Clear()
             TextBox3_nome.Clear()
@@ -86,7 +86,7 @@ Public Class SmsUsersPanel
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim dgv As DataGridView = Me.DataGridView1
         If dgv.SelectedRows.Count = 1 Then
-            Me.lastmodifyindex = CType(dgv.SelectedRows(0), System.Windows.Forms.DataGridViewBand).Index
+            Me.lastmodifyindex = dgv.SelectedRows(0).Index
             TextBox2_numero.Text = dgv.SelectedRows.Item(0).Cells(2).Value
             TextBox3_nome.Text = dgv.SelectedRows.Item(0).Cells(3).Value
             dgv.Rows.Remove(dgv.SelectedRows(0))
@@ -100,30 +100,30 @@ Public Class SmsUsersPanel
     ''' Silently does nothing once 8 rows exist, and the text boxes then keep their contents.
     ''' </summary>
     Private Sub AddUser(ByVal Numero As String, ByVal Nome As String)
-        Dim icona1s As Integer
-        Dim rowa As System.Windows.Forms.DataGridViewRow
+        Dim rowCount As Integer
+        Dim row As System.Windows.Forms.DataGridViewRow
         With DataGridView1
             .SuspendLayout()
-            icona1s = DataGridView1.Rows.Count
-            If icona1s < 8 Then
-                rowa = New System.Windows.Forms.DataGridViewRow
-                rowa.Resizable = DataGridViewTriState.False
+            rowCount = DataGridView1.Rows.Count
+            If rowCount < 8 Then
+                row = New System.Windows.Forms.DataGridViewRow
+                row.Resizable = DataGridViewTriState.False
                 ' Cell order is icon, position (1-based), number, name; GetUsers and GetUsersList
                 ' read cells 2 and 3.
-                rowa.CreateCells(DataGridView1, icoimage, icona1s + 1, Numero, Nome)
-                rowa.Height = 18
+                row.CreateCells(DataGridView1, icoimage, rowCount + 1, Numero, Nome)
+                row.Height = 18
                 'Se è attivo il modifica usa il punto della modifica come indice
                 If Me.modifyenabled Then
-                    .Rows.Insert(Math.Min(Me.lastmodifyindex, .Rows.Count), rowa)
+                    .Rows.Insert(Math.Min(Me.lastmodifyindex, .Rows.Count), row)
                     Me.modifyenabled = False
                 Else
-                    DataGridView1.Rows.Add(rowa)
+                    DataGridView1.Rows.Add(row)
                 End If
                 ' Inserting shifts the rows below, so every position number is rewritten from 1.
-                icona1s = 0
-                For Each rowa In DataGridView1.Rows
-                    icona1s += 1
-                    rowa.Cells(1).Value = icona1s
+                rowCount = 0
+                For Each row In DataGridView1.Rows
+                    rowCount += 1
+                    row.Cells(1).Value = rowCount
                 Next
                 Dim lastIndex As Integer = .Rows.Count - 1
                 If lastIndex > 0 Then
@@ -250,7 +250,7 @@ Public Class SmsUsersPanel
     ''' row count returns all zeros. Example: "+3912" fills bytes 0-4 and leaves 5-15 zero.
     ''' </summary>
     Public Function GetUsers(ByVal index As Integer) As Byte()
-        Dim User(63) As Byte
+        Dim data(63) As Byte
         If DataGridView1.RowCount > index Then
             Dim number As String = Me.DataGridView1.Rows.Item(index).Cells(2).Value
             Dim userName As String = Me.DataGridView1.Rows.Item(index).Cells(3).Value
@@ -261,22 +261,22 @@ Public Class SmsUsersPanel
             ' Only the first 16 characters are taken, matching the MaxLength of 16 on both text
             ' boxes.
             For i As Integer = 0 To 15
-                User(i) = Asc(number.Chars(i))
-                User(i + 16) = Asc(userName.Chars(i))
+                data(i) = Asc(number.Chars(i))
+                data(i + 16) = Asc(userName.Chars(i))
             Next
 
-            Return User
+            Return data
         Else
-            Return User
+            Return data
         End If
     End Function
 
     Public Function GetUsersList() As List(Of User)
-        Dim ku As New List(Of User)()
-        For Each Dt As DataGridViewRow In Me.DataGridView1.Rows
-            ku.Add(New User(Dt.Cells(2).Value, Dt.Cells(3).Value))
+        Dim users As New List(Of User)()
+        For Each row As DataGridViewRow In Me.DataGridView1.Rows
+            users.Add(New User(row.Cells(2).Value, row.Cells(3).Value))
         Next
-        Return ku
+        Return users
     End Function
 
     ''' <summary>
@@ -288,10 +288,10 @@ Public Class SmsUsersPanel
             Exit Sub
         End If
         Dim buffernum As Byte() = ByteConversion.SubBytes(data, 0, 16)
-        Dim buffer2nam As Byte() = ByteConversion.SubBytes(data, 16, 16)
+        Dim buffernam As Byte() = ByteConversion.SubBytes(data, 16, 16)
 
         If Not buffernum(0) = 0 Then
-            AddUser(ByteConversion.BytesToAscii(buffernum), ByteConversion.BytesToAscii(buffer2nam))
+            AddUser(ByteConversion.BytesToAscii(buffernum), ByteConversion.BytesToAscii(buffernam))
         End If
     End Sub
 
@@ -311,12 +311,12 @@ Public Class SmsUsersPanel
             Exit Sub
         End If
         Dim buffernum As Byte() = ByteConversion.SubBytes(data, 0, 16)
-        Dim buffer2nam As Byte() = ByteConversion.SubBytes(data, 16, 16)
+        Dim buffernam As Byte() = ByteConversion.SubBytes(data, 16, 16)
 
         ' A zero first number byte marks an empty slot, so it is skipped and does not become a
         ' blank contact.
         If Not buffernum(0) = 0 Then
-            UsersList.Add(New User(ByteConversion.BytesToAscii(buffernum), ByteConversion.BytesToAscii(buffer2nam)))
+            UsersList.Add(New User(ByteConversion.BytesToAscii(buffernum), ByteConversion.BytesToAscii(buffernam)))
         End If
     End Sub
 
@@ -377,11 +377,11 @@ Public Class SmsUsersPanel
     Private Sub Button4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button4.Click
 
         If DataGridView1.SelectedRows.Count > 0 Then
-            Dim usnr As DataGridViewRow = DataGridView1.SelectedRows(0)
-            Dim index As Integer = usnr.Index
+            Dim row As DataGridViewRow = DataGridView1.SelectedRows(0)
+            Dim index As Integer = row.Index
             If index > 0 Then
                 DataGridView1.Rows.RemoveAt(index)
-                DataGridView1.Rows.Insert(index - 1, usnr)
+                DataGridView1.Rows.Insert(index - 1, row)
                 Dim RowN As Integer
                 For Each r As DataGridViewRow In DataGridView1.Rows
                     RowN += 1
@@ -396,12 +396,12 @@ Public Class SmsUsersPanel
 
     Private Sub Button5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button5.Click
         If DataGridView1.SelectedRows.Count > 0 Then
-            Dim usnr As DataGridViewRow = DataGridView1.SelectedRows(0)
-            Dim index As Integer = usnr.Index
+            Dim row As DataGridViewRow = DataGridView1.SelectedRows(0)
+            Dim index As Integer = row.Index
             ' The last row cannot move down.
             If index < DataGridView1.Rows.Count - 1 Then
                 DataGridView1.Rows.RemoveAt(index)
-                DataGridView1.Rows.Insert(index + 1, usnr)
+                DataGridView1.Rows.Insert(index + 1, row)
                 Dim RowN As Integer
                 For Each r As DataGridViewRow In DataGridView1.Rows
                     RowN += 1

@@ -33,26 +33,26 @@ Public Class matrix
     End Sub
 
     ''' <summary>
-    ''' b is a count: the first b users are enabled. For example, 3 enables U1 to U3, and 8 or more
+    ''' The first count users are enabled. For example, 3 enables U1 to U3, and 8 or more
     ''' enables all. Ticks are left as they are, so GetUsers can still report disabled users.
     ''' </summary>
-    Public Sub SetUsersEnabled(ByVal b As Byte)
-        LabelU1.Enabled = b > 0
-        LabelU2.Enabled = b > 1
-        LabelU3.Enabled = b > 2
-        LabelU4.Enabled = b > 3
-        LabelU5.Enabled = b > 4
-        LabelU6.Enabled = b > 5
-        LabelU7.Enabled = b > 6
-        LabelU8.Enabled = b > 7
-        CheckBox2_user1.Enabled = b > 0
-        CheckBox3_user2.Enabled = b > 1
-        CheckBox4_user3.Enabled = b > 2
-        CheckBox5_user4.Enabled = b > 3
-        CheckBox6_user5.Enabled = b > 4
-        CheckBox7_user6.Enabled = b > 5
-        CheckBox8_user7.Enabled = b > 6
-        CheckBox9_user8.Enabled = b > 7
+    Public Sub SetUsersEnabled(ByVal count As Byte)
+        LabelU1.Enabled = count > 0
+        LabelU2.Enabled = count > 1
+        LabelU3.Enabled = count > 2
+        LabelU4.Enabled = count > 3
+        LabelU5.Enabled = count > 4
+        LabelU6.Enabled = count > 5
+        LabelU7.Enabled = count > 6
+        LabelU8.Enabled = count > 7
+        CheckBox2_user1.Enabled = count > 0
+        CheckBox3_user2.Enabled = count > 1
+        CheckBox4_user3.Enabled = count > 2
+        CheckBox5_user4.Enabled = count > 3
+        CheckBox6_user5.Enabled = count > 4
+        CheckBox7_user6.Enabled = count > 5
+        CheckBox8_user7.Enabled = count > 6
+        CheckBox9_user8.Enabled = count > 7
     End Sub
 
     Public Sub clear()
