@@ -43,7 +43,7 @@ Module fw_update_module
                 ' Process.Start returns at once, without waiting for the loader to finish. The
                 ' paths are handed on with the system's separator: Mono reads a backslash in the
                 ' arguments as an escape.
-                Dim bootProcess As Process = Process.Start(blpath.Replace("\"c, IO.Path.DirectorySeparatorChar), "-w " & fwpath.Replace("\"c, IO.Path.DirectorySeparatorChar))
+                Process.Start(blpath.Replace("\"c, IO.Path.DirectorySeparatorChar), "-w " & fwpath.Replace("\"c, IO.Path.DirectorySeparatorChar))
                 Return True
             End If
             Return False

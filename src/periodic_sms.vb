@@ -10,7 +10,7 @@ Public Class periodic_sms
     ''' index as Form1.SetLanguage gives it: 0 German, 1 English, 2 French, 3 Italian.
     ''' </summary>
     Public Sub SetLanguage(ByVal index As Integer)
-        Dim man As ResourceManager = {My.Resources2.ResourceStrings.ResourceManager, My.Resources2.en.ResourceManager, My.Resources.fr.ResourceManager, My.Resources.it.ResourceManager}(index)
+        Dim man As ResourceManager = {My.Resources2.de.ResourceManager, My.Resources2.en.ResourceManager, My.Resources.fr.ResourceManager, My.Resources.it.ResourceManager}(index)
         Datalogger1.SetLanguage(man)
         Datalogger1.SetTitles(man.GetString("opstr13"), man.GetString("opstr14"))
         Matrix1.SetLanguage(man)

@@ -9,7 +9,7 @@ Namespace My.Resources2
     '''</summary>
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "4.0.0.0"), _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
-    Friend Class ResourceStrings
+    Friend Class de
 
         Private Shared resourceMan As Global.System.Resources.ResourceManager
 
@@ -26,7 +26,7 @@ Namespace My.Resources2
         Friend Shared ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
             Get
                 If Object.ReferenceEquals(resourceMan, Nothing) Then
-                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("TALLENIA.de", GetType(ResourceStrings).Assembly)
+                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("TALLENIA.de", GetType(de).Assembly)
                     resourceMan = temp
                 End If
                 Return resourceMan
