@@ -289,14 +289,13 @@ Partial Public Class Form1
                     If changed Then
                         InvokeControl(Of System.Windows.Forms.ToolStrip)(ToolStrip1, _
                           Sub(x As ToolStrip)
-                              ' This is item index 4 of ToolStrip1. Reordering the strip moves the
-                              ' orange marker to another button.
-                              x.Items(4).BackColor = Color.Orange
+                              ' The Write button turns orange while the form differs from the unit.
+                              Button4Write.BackColor = Color.Orange
                           End Sub)
                     Else
                         InvokeControl(Of System.Windows.Forms.ToolStrip)(ToolStrip1, _
                          Sub(x As ToolStrip)
-                             x.Items(4).BackColor = SystemColors.Control
+                             Button4Write.BackColor = SystemColors.Control
                          End Sub)
 
                     End If
