@@ -212,15 +212,15 @@ Public Class sinottico
         End Select
     End Sub
     Private Sub setstatus(ByVal b As Byte)
-        Dim barray As String
-        ' The string is reversed so that barray(n) holds bit n of the status byte.
-        barray = Convert.ToString(b, 2).PadLeft(8, "0")
-        barray = StrReverse(barray)
-        If (Val(barray(0))) Then
+        Dim bits As String
+        ' The string is reversed so that bits(n) holds bit n of the status byte.
+        bits = Convert.ToString(b, 2).PadLeft(8, "0")
+        bits = StrReverse(bits)
+        If (Val(bits(0))) Then
         End If
         ' Bit 1 shows the SMS icon in colour and sets smsflag to False; a clear bit 1 sets it to
         ' True.
-        If (Val(barray(1))) Then
+        If (Val(bits(1))) Then
             smsflag = False
             LabelSMS.Visible = True
             PictureBox4_sms.Image = sms
@@ -229,27 +229,27 @@ Public Class sinottico
             LabelSMS.Visible = False
             PictureBox4_sms.Image = smsgray
         End If
-        If (Val(barray(0)) And Not CBool(Val(barray(2)))) Then
+        If (Val(bits(0)) And Not CBool(Val(bits(2)))) Then
         End If
-        If (Val(barray(3))) Then
+        If (Val(bits(3))) Then
         End If
         ' Bit 4 set shows the gray SIM and the SIM label. Clear sends &H10, so the SIM starts out
         ' grayed.
-        If (Val(barray(4)) <> 0) Then
+        If (Val(bits(4)) <> 0) Then
             PictureBox5_sim.Image = simgray
             LabelSim.Visible = True
         Else
             PictureBox5_sim.Image = sim
             LabelSim.Visible = False
         End If
-        If (Val(barray(5))) Then
+        If (Val(bits(5))) Then
             'have been wrong password
             'have been wrongs command
         End If
-        If (Val(barray(6))) Then
+        If (Val(bits(6))) Then
             'ring on the line
         End If
-        If (Val(barray(7))) Then
+        If (Val(bits(7))) Then
             'ping from platform
         End If
         PictureBox6_clessidra.Image = clessidragray
